@@ -1,0 +1,4 @@
+Partial Class MainDisp
+    Inherits System.Windows.Forms.Form
+
+End Class
