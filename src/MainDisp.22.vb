@@ -9,7 +9,7 @@ Partial Public Class MainDisp
 
     Private Sub Menu_Load_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Load.Click
         Dim stLineFromFile As String       'LINE INPUT DATA BUFFER
-        Dim flNo As String                 'FILE No
+        Dim flNo As Integer                'FILE No
         Dim i As Integer                   'LOOP COUNTER
         Dim res As System.Windows.Forms.DialogResult
 
