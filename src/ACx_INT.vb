@@ -7,7 +7,7 @@ Imports ShinkoComm_V100
 ''' Values shared by every window: the communication settings, the controller's settings
 ''' (setdata, 0 to 359), the monitored words, the chart state and the flags between them.
 ''' </summary>
-Module ACx_INT
+Partial Module ACx_INT
 
 #Region "通信設定"
     Public ACxCom As shkComm                        'シリアル通信
