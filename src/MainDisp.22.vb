@@ -243,11 +243,9 @@ Partial Public Class MainDisp
 
         If ACx_INT.onlineflg = True Then        'ONLINE CHECK
             If Menu_Trace.Checked = False Then
-                Count = ACx_INT.Chart_sw_PV
-                Count = ACx_INT.Chart_sw_SV
-                Count = ACx_INT.Chart_sw_MV1
+                Count = ACx_INT.Chart_sw_PV + ACx_INT.Chart_sw_SV + ACx_INT.Chart_sw_MV1
                 If (ACx_INT.MonOPUSE And &H100) = &H100 Then
-                    Count = ACx_INT.Chart_sw_MV2
+                    Count = Count + ACx_INT.Chart_sw_MV2
                 End If
                 ' Tracing starts only when Count is nonzero. Otherwise msg116 is shown and the
                 ' menu stays unchecked.
