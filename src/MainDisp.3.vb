@@ -102,7 +102,7 @@ Partial Public Class MainDisp
                 ReadCommand = Mid(CommandNo(nom), 5, 4)
         End Select
         ACxCom.EventsCheck = True                                     '通信中は一時他の処理を止める
-        SendStr = Sendcomm(CStr(32), CStr(32), "03", ReadCommand, "", 3)
+        SendStr = Sendcomm(strAdr, "", "03", ReadCommand, "", 3)
         ' Cleared before checking the reply; set again below only when no reply arrived.
         Commstopflg = False                   ':通信の中断解除
         '------------------------------------------------

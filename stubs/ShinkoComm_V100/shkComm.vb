@@ -1,5 +1,6 @@
 ' Stand-in for the serial-port class of the maker's library ShinkoComm_V100, which is not to be
-' had here. It holds the port settings the program gives it and opens and closes the "port".
+' had here. It holds the port settings the program gives it, opens and closes the "port", and
+' carries each frame to the controller stand-in (Controller.vb) in place of the line.
 Option Strict Off
 Option Explicit On
 
@@ -19,6 +20,7 @@ Namespace ShinkoComm_V100
         Public Property ComMsgCheck As Boolean
 
         Private m_Open As Boolean
+        Private ReadOnly m_In As New System.Collections.Generic.List(Of Byte)
 
         ''' <summary>Setting it lets the window handle its pending messages while a frame is under way.</summary>
         Public WriteOnly Property EventsCheck As Boolean
@@ -41,7 +43,21 @@ Namespace ShinkoComm_V100
         ''' <summary>Closes the port; safe when it is already closed.</summary>
         Public Sub PortClose()
             m_Open = False
+            m_In.Clear()
         End Sub
+
+        ''' <summary>Sends a frame's bytes down the line; the controller's answer, if any, arrives at once.</summary>
+        Public Sub Send(ByVal frame As Byte())
+            Dim answer As Byte() = Controller.Instance.Answer(frame, Me)
+            If answer IsNot Nothing Then m_In.AddRange(answer)
+        End Sub
+
+        ''' <summary>The bytes that have arrived since the last call.</summary>
+        Public Function Receive() As Byte()
+            Dim got As Byte() = m_In.ToArray()
+            m_In.Clear()
+            Return got
+        End Function
 
     End Class
 
