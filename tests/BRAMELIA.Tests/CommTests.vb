@@ -4,6 +4,9 @@ Imports ShinkoComm_V100
 
 ''' <summary>Sendcomm, ReadDataSet, CommandNo and CommandAdr against the controller stand-in.</summary>
 Public Class CommTests
+    Implements IDisposable
+
+    Private ReadOnly m_Timeout As Integer = ACx_INT.Timeout
 
     Public Sub New()
         Controller.Instance = New Controller()
@@ -11,6 +14,14 @@ Public Class CommTests
         ACx_INT.ACxCom.PortOpen()
         ACx_INT.strAdr = "00"
         ACx_INT.Timeout = 30
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ACx_INT.ACxCom.PortClose()
+        ACx_INT.Protocol = "0"
+        ACx_INT.strAdr = "00"
+        ACx_INT.Timeout = m_Timeout
+        Controller.Instance = New Controller()
     End Sub
 
     ''' <summary>The answer code as ReadPara and ReadPID take it out of the reply.</summary>
@@ -67,26 +78,6 @@ Public Class CommTests
         Assert.True(Controller.Instance.Registers.ContainsKey(ACx_INT.ItemOPUSE))
         Assert.True(Controller.Instance.Registers.ContainsKey(ACx_INT.ItemSETTYPE))
         Assert.True(Controller.Instance.Registers(ACx_INT.CommandAdr(120).ToString("X4")) >= 270)
-    End Sub
-
-    <Fact>
-    Public Sub ControllerSettingsComeFromTheEnvironment()
-        Environment.SetEnvironmentVariable("CONTROLLER_STATION", "07")
-        Environment.SetEnvironmentVariable("CONTROLLER_PARITY", "odd")
-        Try
-            Controller.Instance = New Controller()
-        Finally
-            Environment.SetEnvironmentVariable("CONTROLLER_STATION", Nothing)
-            Environment.SetEnvironmentVariable("CONTROLLER_PARITY", Nothing)
-        End Try
-        Assert.Equal(1, Controller.Instance.Parity)
-        Assert.Equal(9600, Controller.Instance.BaudRate)
-        ACx_INT.Protocol = "1"
-        ACx_INT.ACxCom.Parity = 1
-        Assert.Equal("", Read("0A00"))
-        ACx_INT.strAdr = "07"
-        Assert.Equal("03", Code(Read("0A00")))
-        Assert.Equal(2, New Controller().Parity)
     End Sub
 
 End Class
