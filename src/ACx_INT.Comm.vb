@@ -94,7 +94,7 @@ Partial Module ACx_INT
     ''' MonSTATUS2 (116) and Monbar_graph (358).
     ''' </summary>
     Public Sub ReadDataSet(ByVal reply As String, ByVal index As Integer)
-        Dim v As Short = CShort(Val("&H" & Mid(reply, If(Protocol = "0", 2, If(Protocol = "1", 8, 7)), 4)))
+        Dim v As Short = ReplyWord(reply)
         If index >= 0 AndAlso index <= UBound(setdata) Then setdata(index) = v
         Select Case index
             Case 110 : MonMV1 = v
@@ -106,6 +106,20 @@ Partial Module ACx_INT
             Case 358 : Monbar_graph = v
         End Select
     End Sub
+
+    ''' <summary>The data word of an accepted reply, signed: "FFCE" gives -50.</summary>
+    Public Function ReplyWord(ByVal reply As String) As Short
+        Return CShort(Val("&H" & Mid(reply, If(Protocol = "0", 2, If(Protocol = "1", 8, 7)), 4)))
+    End Function
+
+    ''' <summary>
+    ''' True when the controller accepted the request, as ReadPara and ReadPID check it: ACK first for
+    ''' "0", else the function func ("03" or "06") at characters 4-5 for "1" and 3-4 for "2".
+    ''' </summary>
+    Public Function ReplyOK(ByVal reply As String, ByVal func As String) As Boolean
+        If Protocol = "0" Then Return Mid(reply, 1, 1) = Chr(6)
+        Return Mid(reply, If(Protocol = "1", 4, 3), 2) = func
+    End Function
 
     Private Function Bcc(ByVal text As String) As String
         Return (text.Sum(Function(c) AscW(c)) Mod 256).ToString("X2")

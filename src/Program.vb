@@ -53,11 +53,15 @@ Module Program
         End With
     End Sub
 
-    ''' <summary>Shows the splash until its timer hides it. It is never closed: closing asks to exit.</summary>
+    ''' <summary>
+    ''' Shows the splash, checks the controller (standby) meanwhile, and waits until the splash's
+    ''' timer hides it. It is never closed: closing asks to exit.
+    ''' </summary>
     Sub ShowOpening()
         ACx_INT.StepEnd = False
         ACx_INT.Opencount = 0
         Opening.Show()
+        ACx_INT.StandbyCheck()
         Do Until ACx_INT.StepEnd
             Application.DoEvents()
             Threading.Thread.Sleep(20)
