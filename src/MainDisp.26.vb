@@ -160,6 +160,18 @@ Partial Public Class MainDisp
 
     End Sub
 
+    ' Page indexes of TabControl3 (Tab01 to Tab08 in the order they are added)
+    Public Enum TabPageINDEX
+        YOKOKUMENU = 0
+        SETTEIMENU1 = 1
+        SETTEIMENU2 = 2
+        RENDO = 3
+        ALARMMENU = 4
+        ALARMHISTORY = 5
+        DATAMENU1 = 6
+        DATAMENU2 = 7
+    End Enum
+
     Public Class TabPageManager
         Private _tabPageInfos As TabPageInfo() = Nothing
         Private _tabControl As TabControl = Nothing

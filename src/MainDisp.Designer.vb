@@ -5,6 +5,501 @@ Partial Public Class MainDisp
     'Windows フォーム デザイナーで必要です。
     Private components As System.ComponentModel.IContainer
 
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    ' The rows of items (Cmd_SetNNN/Lbl_NNN/Lbl_TNNN, Cmd_PSetNNN/Lbl_PNNN/Lbl_PTNNN and
+    ' Cmd_SetNNN/Lbl_NNN/Lbl_BNNN) are made by loops through PutRow.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.Menu1 = New System.Windows.Forms.MenuStrip
+        Me.Menu_File = New System.Windows.Forms.ToolStripMenuItem
+        Me.Menu_Upload = New System.Windows.Forms.ToolStripMenuItem
+        Me.Menu_Down = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.Menu_Save = New System.Windows.Forms.ToolStripMenuItem
+        Me.Menu_Load = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.Menu_Print = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.Menu_Exit = New System.Windows.Forms.ToolStripMenuItem
+        Me.Menu_Online = New System.Windows.Forms.ToolStripMenuItem
+        Me.Menu_Trace = New System.Windows.Forms.ToolStripMenuItem
+        Me.Menu_Set = New System.Windows.Forms.ToolStripMenuItem
+        Me.Menu_Comm = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
+        Me.Menu_Change = New System.Windows.Forms.ToolStripMenuItem
+        Me.Menu_Help1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.Menu_Help2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator
+        Me.Menu_Version = New System.Windows.Forms.ToolStripMenuItem
+        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
+        Me.StatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.StatusLabel2 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.StatusLabel3 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.StatusLabel4 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.Lbl_PV1 = New System.Windows.Forms.Label
+        Me.Lbl_PV = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.Lbl_UP = New System.Windows.Forms.Label
+        Me.Lbl_DOWN = New System.Windows.Forms.Label
+        Me.Lbl_SV1 = New System.Windows.Forms.Label
+        Me.Lbl_SV = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Lbl_MV1 = New System.Windows.Forms.Label
+        Me.Lbl_MV1_1 = New System.Windows.Forms.Label
+        Me.ProgressBar1 = New System.Windows.Forms.ProgressBar
+        Me.Lbl_MV1_2 = New System.Windows.Forms.Label
+        Me.Lbl_MV1_3 = New System.Windows.Forms.Label
+        Me.Lbl_MV1_4 = New System.Windows.Forms.Label
+        Me.GroupBox6 = New System.Windows.Forms.GroupBox
+        Me.ProgressBar3 = New System.Windows.Forms.ProgressBar
+        Me.ProgressBar4 = New System.Windows.Forms.ProgressBar
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.Lbl_MV2 = New System.Windows.Forms.Label
+        Me.Lbl_MV2_1 = New System.Windows.Forms.Label
+        Me.ProgressBar2 = New System.Windows.Forms.ProgressBar
+        Me.Lbl_MV2_2 = New System.Windows.Forms.Label
+        Me.Lbl_MV2_3 = New System.Windows.Forms.Label
+        Me.Lbl_MV2_4 = New System.Windows.Forms.Label
+        Me.Lbl_MEMO1 = New System.Windows.Forms.Label
+        Me.Lbl_MEMO = New System.Windows.Forms.Label
+        Me.Lbl_TIME2 = New System.Windows.Forms.Label
+        Me.Lbl_TIME = New System.Windows.Forms.Label
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.Lbl_OUT1 = New System.Windows.Forms.Label
+        Me.Lbl_OUT2 = New System.Windows.Forms.Label
+        Me.Lbl_AT = New System.Windows.Forms.Label
+        Me.Lbl_WAIT = New System.Windows.Forms.Label
+        Me.Lbl_EVT1 = New System.Windows.Forms.Label
+        Me.Lbl_EVT2 = New System.Windows.Forms.Label
+        Me.Lbl_EVT3 = New System.Windows.Forms.Label
+        Me.Lbl_EVT4 = New System.Windows.Forms.Label
+        Me.Lbl_EVT5 = New System.Windows.Forms.Label
+        Me.Lbl_IN1 = New System.Windows.Forms.Label
+        Me.Lbl_IN2 = New System.Windows.Forms.Label
+        Me.Lbl_IN3 = New System.Windows.Forms.Label
+        Me.Lbl_IN4 = New System.Windows.Forms.Label
+        Me.Lbl_CT1_1 = New System.Windows.Forms.Label
+        Me.Lbl_CT1 = New System.Windows.Forms.Label
+        Me.Lbl_CT1_2 = New System.Windows.Forms.Label
+        Me.Lbl_CT2_1 = New System.Windows.Forms.Label
+        Me.Lbl_CT2 = New System.Windows.Forms.Label
+        Me.Lbl_CT2_2 = New System.Windows.Forms.Label
+        Me.Lbl_ONLINE = New System.Windows.Forms.Label
+        Me.Lbl_STANDBY = New System.Windows.Forms.Label
+        Me.Cmd_ONLINE = New System.Windows.Forms.Button
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.Lbl_Com1 = New System.Windows.Forms.Label
+        Me.Lbl_Com2 = New System.Windows.Forms.Label
+        Me.Lbl_Com3 = New System.Windows.Forms.Label
+        Me.Lbl_Com4 = New System.Windows.Forms.Label
+        Me.Lbl_Com5 = New System.Windows.Forms.Label
+        Me.TabControl1 = New System.Windows.Forms.TabControl
+        Me.TabPage1 = New System.Windows.Forms.TabPage
+        Me.TabPage2 = New System.Windows.Forms.TabPage
+        Me.TabPage3 = New System.Windows.Forms.TabPage
+        Me.TabControl2 = New System.Windows.Forms.TabControl
+        Me.TabPage4 = New System.Windows.Forms.TabPage
+        Me.TabPage5 = New System.Windows.Forms.TabPage
+        Me.TabPage6 = New System.Windows.Forms.TabPage
+        Me.TabPage7 = New System.Windows.Forms.TabPage
+        Me.TabPage8 = New System.Windows.Forms.TabPage
+        Me.TabPage9 = New System.Windows.Forms.TabPage
+        Me.TabControl4 = New System.Windows.Forms.TabControl
+        Me.Block1 = New System.Windows.Forms.TabPage
+        Me.Block2 = New System.Windows.Forms.TabPage
+        Me.Block3 = New System.Windows.Forms.TabPage
+        Me.Block4 = New System.Windows.Forms.TabPage
+        Me.Block5 = New System.Windows.Forms.TabPage
+        Me.TabControl3 = New System.Windows.Forms.TabControl
+        Me.Tab01 = New System.Windows.Forms.TabPage
+        Me.Tab02 = New System.Windows.Forms.TabPage
+        Me.Tab03 = New System.Windows.Forms.TabPage
+        Me.Tab04 = New System.Windows.Forms.TabPage
+        Me.Tab05 = New System.Windows.Forms.TabPage
+        Me.Tab06 = New System.Windows.Forms.TabPage
+        Me.Tab07 = New System.Windows.Forms.TabPage
+        Me.Tab08 = New System.Windows.Forms.TabPage
+        Me.Label6 = New System.Windows.Forms.Label
+        Me.Label8 = New System.Windows.Forms.Label
+        Me.Label9 = New System.Windows.Forms.Label
+        Me.Label10 = New System.Windows.Forms.Label
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox
+        Me.Label11 = New System.Windows.Forms.Label
+        Me.Label12 = New System.Windows.Forms.Label
+        Me.Label13 = New System.Windows.Forms.Label
+        Me.Label14 = New System.Windows.Forms.Label
+        Me.Label15 = New System.Windows.Forms.Label
+        Me.Label16 = New System.Windows.Forms.Label
+        Me.Label17 = New System.Windows.Forms.Label
+        Me.Label18 = New System.Windows.Forms.Label
+        Me.Label19 = New System.Windows.Forms.Label
+        Me.Label20 = New System.Windows.Forms.Label
+        Me.Label21 = New System.Windows.Forms.Label
+        Me.Label22 = New System.Windows.Forms.Label
+        Me.Label_PV = New System.Windows.Forms.Label
+        Me.Label_SV = New System.Windows.Forms.Label
+        Me.Label_MV1 = New System.Windows.Forms.Label
+        Me.Label_MV2 = New System.Windows.Forms.Label
+        Me.Label23 = New System.Windows.Forms.Label
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox
+        Me.Cmd_Time = New System.Windows.Forms.Button
+        Me.Lbl_T2 = New System.Windows.Forms.Label
+        Me.Lbl_T3 = New System.Windows.Forms.Label
+        Me.Opt_01 = New System.Windows.Forms.RadioButton
+        Me.Opt_02 = New System.Windows.Forms.RadioButton
+        Me.Opt_03 = New System.Windows.Forms.RadioButton
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox
+        Me.Cmd_SH = New System.Windows.Forms.Button
+        Me.Lbl_High1 = New System.Windows.Forms.Label
+        Me.Cmd_SL = New System.Windows.Forms.Button
+        Me.Lbl_Low1 = New System.Windows.Forms.Label
+        Me.Cmd_Division = New System.Windows.Forms.Button
+        Me.Lbl_Division1 = New System.Windows.Forms.Label
+        Me.GroupBox5 = New System.Windows.Forms.GroupBox
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox
+        Me.CheckBox3 = New System.Windows.Forms.CheckBox
+        Me.CheckBox4 = New System.Windows.Forms.CheckBox
+        Me.Cmd_Color1 = New System.Windows.Forms.Button
+        Me.Cmd_Color2 = New System.Windows.Forms.Button
+        Me.Cmd_Color3 = New System.Windows.Forms.Button
+        Me.Cmd_Color4 = New System.Windows.Forms.Button
+        Me.Cmd_Start1 = New System.Windows.Forms.Button
+        Me.Cmd_Start2 = New System.Windows.Forms.Button
+        Me.Lbl_Msg = New System.Windows.Forms.Label
+        Me.Label7 = New System.Windows.Forms.Label
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer_Main = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer_Chart = New System.Windows.Forms.Timer(Me.components)
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
+        Me.SaveFileDialog2 = New System.Windows.Forms.SaveFileDialog
+        Me.PrintDialog1 = New System.Windows.Forms.PrintDialog
+        Me.ColorDialog1 = New System.Windows.Forms.ColorDialog
+        Me.HelpProvider1 = New System.Windows.Forms.HelpProvider
+        Me.PrintForm1 = New Microsoft.VisualBasic.PowerPacks.Printing.PrintForm(Me.components)
+        Dim containers() As Control = {Me.GroupBox1, Me.GroupBox6, Me.GroupBox2, Me.TabControl1, Me.TabPage1, Me.TabPage2, Me.TabPage3, _
+            Me.TabControl2, Me.TabControl4, Me.TabControl3, Me.GroupBox3, Me.GroupBox4, Me.GroupBox5, Me.Menu1, Me.StatusStrip1}
+        For Each c As Control In containers
+            c.SuspendLayout()
+        Next
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Menu1
+        '
+        Me.Menu1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Menu_File, Me.Menu_Online, Me.Menu_Set, Me.Menu_Help1})
+        Me.Menu_File.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Menu_Upload, Me.Menu_Down, Me.ToolStripSeparator1, _
+            Me.Menu_Save, Me.Menu_Load, Me.ToolStripSeparator2, Me.Menu_Print, Me.ToolStripSeparator3, Me.Menu_Exit})
+        Me.Menu_Online.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Menu_Trace})
+        Me.Menu_Set.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Menu_Comm, Me.ToolStripSeparator4, Me.Menu_Change})
+        Me.Menu_Help1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Menu_Help2, Me.ToolStripSeparator5, Me.Menu_Version})
+        Me.Menu1.Name = "Menu1"
+        PutItem(Me.Menu_File, "Menu_File", "&File")
+        PutItem(Me.Menu_Upload, "Menu_Upload", "&Upload")
+        PutItem(Me.Menu_Down, "Menu_Down", "&Download")
+        PutItem(Me.Menu_Save, "Menu_Save", "&Save...")
+        PutItem(Me.Menu_Load, "Menu_Load", "&Load...")
+        PutItem(Me.Menu_Print, "Menu_Print", "&Print...")
+        PutItem(Me.Menu_Exit, "Menu_Exit", "E&xit")
+        PutItem(Me.Menu_Online, "Menu_Online", "&Online")
+        PutItem(Me.Menu_Trace, "Menu_Trace", "&Trace")
+        PutItem(Me.Menu_Set, "Menu_Set", "&Setting")
+        PutItem(Me.Menu_Comm, "Menu_Comm", "&Communication...")
+        PutItem(Me.Menu_Change, "Menu_Change", "&Option...")
+        PutItem(Me.Menu_Help1, "Menu_Help1", "&Help")
+        PutItem(Me.Menu_Help2, "Menu_Help2", "&Help")
+        PutItem(Me.Menu_Version, "Menu_Version", "&Version...")
+        '
+        'StatusStrip1
+        '
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StatusLabel1, Me.StatusLabel2, Me.StatusLabel3, Me.StatusLabel4})
+        Me.StatusStrip1.Name = "StatusStrip1"
+        PutItem(Me.StatusLabel1, "StatusLabel1", "")
+        Me.StatusLabel1.AutoSize = False
+        Me.StatusLabel1.Size = New System.Drawing.Size(40, 17)
+        PutItem(Me.StatusLabel2, "StatusLabel2", "")
+        Me.StatusLabel2.Spring = True
+        PutItem(Me.StatusLabel3, "StatusLabel3", My.Resources.msg106)
+        PutItem(Me.StatusLabel4, "StatusLabel4", My.Resources.msg087)
+        '
+        'GroupBox1: the monitor
+        '
+        Put(Me.GroupBox1, "GroupBox1", Me, 4, 28, 232, 560)
+        Put(Me.Lbl_PV1, "Lbl_PV1", Me.GroupBox1, 8, 24, 40, 20, "PV")
+        Put(Me.Lbl_PV, "Lbl_PV", Me.GroupBox1, 50, 16, 124, 34)
+        Boxed(Me.Lbl_PV, System.Drawing.ContentAlignment.MiddleRight)
+        Me.Lbl_PV.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Bold)
+        Put(Me.Label1, "Label1", Me.GroupBox1, 178, 24, 48, 20)
+        Put(Me.Lbl_UP, "Lbl_UP", Me.GroupBox1, 50, 54, 60, 18, "UP")
+        Boxed(Me.Lbl_UP, System.Drawing.ContentAlignment.MiddleCenter, System.Windows.Forms.BorderStyle.FixedSingle)
+        Put(Me.Lbl_DOWN, "Lbl_DOWN", Me.GroupBox1, 114, 54, 60, 18, "DOWN")
+        Boxed(Me.Lbl_DOWN, System.Drawing.ContentAlignment.MiddleCenter, System.Windows.Forms.BorderStyle.FixedSingle)
+        Put(Me.Lbl_SV1, "Lbl_SV1", Me.GroupBox1, 8, 84, 40, 20, "SV")
+        Put(Me.Lbl_SV, "Lbl_SV", Me.GroupBox1, 50, 80, 124, 28)
+        Boxed(Me.Lbl_SV, System.Drawing.ContentAlignment.MiddleRight)
+        Me.Lbl_SV.Font = New System.Drawing.Font("Arial", 14.0!, System.Drawing.FontStyle.Bold)
+        Put(Me.Label2, "Label2", Me.GroupBox1, 8, 120, 40, 20, "MV1")
+        Put(Me.Lbl_MV1, "Lbl_MV1", Me.GroupBox1, 50, 118, 80, 22)
+        Boxed(Me.Lbl_MV1, System.Drawing.ContentAlignment.MiddleRight)
+        Put(Me.Lbl_MV1_1, "Lbl_MV1_1", Me.GroupBox1, 134, 120, 24, 20, "%")
+        Put(Me.ProgressBar1, "ProgressBar1", Me.GroupBox1, 8, 144, 216, 16)
+        Put(Me.Lbl_MV1_2, "Lbl_MV1_2", Me.GroupBox1, 8, 162, 24, 14, "0")
+        Put(Me.Lbl_MV1_3, "Lbl_MV1_3", Me.GroupBox1, 104, 162, 24, 14, "50")
+        Put(Me.Lbl_MV1_4, "Lbl_MV1_4", Me.GroupBox1, 196, 162, 28, 14, "100")
+        Put(Me.GroupBox6, "GroupBox6", Me.GroupBox1, 8, 180, 216, 42)
+        Put(Me.ProgressBar3, "ProgressBar3", Me.GroupBox6, 6, 16, 100, 16)
+        Put(Me.ProgressBar4, "ProgressBar4", Me.GroupBox6, 110, 16, 100, 16)
+        Put(Me.Label4, "Label4", Me.GroupBox1, 8, 232, 40, 20, "MV2")
+        Put(Me.Lbl_MV2, "Lbl_MV2", Me.GroupBox1, 50, 230, 80, 22)
+        Boxed(Me.Lbl_MV2, System.Drawing.ContentAlignment.MiddleRight)
+        Put(Me.Lbl_MV2_1, "Lbl_MV2_1", Me.GroupBox1, 134, 232, 24, 20, "%")
+        Put(Me.ProgressBar2, "ProgressBar2", Me.GroupBox1, 8, 256, 216, 16)
+        Put(Me.Lbl_MV2_2, "Lbl_MV2_2", Me.GroupBox1, 8, 274, 24, 14, "0")
+        Put(Me.Lbl_MV2_3, "Lbl_MV2_3", Me.GroupBox1, 104, 274, 24, 14, "50")
+        Put(Me.Lbl_MV2_4, "Lbl_MV2_4", Me.GroupBox1, 196, 274, 28, 14, "100")
+        For Each bar As System.Windows.Forms.ProgressBar In New System.Windows.Forms.ProgressBar() {Me.ProgressBar1, Me.ProgressBar2, Me.ProgressBar3, Me.ProgressBar4}
+            bar.Maximum = 110
+        Next
+        Put(Me.Lbl_MEMO1, "Lbl_MEMO1", Me.GroupBox1, 8, 300, 48, 20, "MEMO")
+        Put(Me.Lbl_MEMO, "Lbl_MEMO", Me.GroupBox1, 60, 298, 70, 22)
+        Boxed(Me.Lbl_MEMO, System.Drawing.ContentAlignment.MiddleRight)
+        Put(Me.Lbl_TIME2, "Lbl_TIME2", Me.GroupBox1, 8, 328, 48, 20)
+        Put(Me.Lbl_TIME, "Lbl_TIME", Me.GroupBox1, 60, 326, 70, 22)
+        Boxed(Me.Lbl_TIME, System.Drawing.ContentAlignment.MiddleRight)
+        Put(Me.Label3, "Label3", Me.GroupBox1, 134, 328, 90, 20)
+        ' Lamps: three rows of five places.
+        Dim lamps() As System.Windows.Forms.Label = {Me.Lbl_OUT1, Me.Lbl_OUT2, Me.Lbl_AT, Me.Lbl_WAIT, Nothing, _
+            Me.Lbl_EVT1, Me.Lbl_EVT2, Me.Lbl_EVT3, Me.Lbl_EVT4, Me.Lbl_EVT5, Me.Lbl_IN1, Me.Lbl_IN2, Me.Lbl_IN3, Me.Lbl_IN4}
+        Dim lampNames() As String = {"Lbl_OUT1", "Lbl_OUT2", "Lbl_AT", "Lbl_WAIT", "", _
+            "Lbl_EVT1", "Lbl_EVT2", "Lbl_EVT3", "Lbl_EVT4", "Lbl_EVT5", "Lbl_IN1", "Lbl_IN2", "Lbl_IN3", "Lbl_IN4"}
+        Dim lampTexts() As String = {"OUT1", "OUT2", "AT", "WAIT", "", "EV1", "EV2", "EV3", "EV4", "EV5", "DI1", "DI2", "DI3", "DI4"}
+        For i As Integer = 0 To lamps.Length - 1
+            If lamps(i) Is Nothing Then Continue For
+            Put(lamps(i), lampNames(i), Me.GroupBox1, 8 + 43 * (i Mod 5), 360 + 26 * (i \ 5), 40, 20, lampTexts(i))
+            Boxed(lamps(i), System.Drawing.ContentAlignment.MiddleCenter, System.Windows.Forms.BorderStyle.FixedSingle)
+        Next
+        Put(Me.Lbl_CT1_1, "Lbl_CT1_1", Me.GroupBox1, 8, 444, 40, 20, "CT1")
+        Put(Me.Lbl_CT1, "Lbl_CT1", Me.GroupBox1, 50, 442, 80, 22)
+        Boxed(Me.Lbl_CT1, System.Drawing.ContentAlignment.MiddleRight)
+        Put(Me.Lbl_CT1_2, "Lbl_CT1_2", Me.GroupBox1, 134, 444, 24, 20, "A")
+        Put(Me.Lbl_CT2_1, "Lbl_CT2_1", Me.GroupBox1, 8, 470, 40, 20, "CT2")
+        Put(Me.Lbl_CT2, "Lbl_CT2", Me.GroupBox1, 50, 468, 80, 22)
+        Boxed(Me.Lbl_CT2, System.Drawing.ContentAlignment.MiddleRight)
+        Put(Me.Lbl_CT2_2, "Lbl_CT2_2", Me.GroupBox1, 134, 470, 24, 20, "A")
+        Put(Me.Lbl_ONLINE, "Lbl_ONLINE", Me.GroupBox1, 8, 498, 106, 22, My.Resources.msg021)
+        Boxed(Me.Lbl_ONLINE, System.Drawing.ContentAlignment.MiddleCenter)
+        Put(Me.Lbl_STANDBY, "Lbl_STANDBY", Me.GroupBox1, 118, 498, 106, 22, My.Resources.msg023)
+        Boxed(Me.Lbl_STANDBY, System.Drawing.ContentAlignment.MiddleCenter)
+        Put(Me.Cmd_ONLINE, "Cmd_ONLINE", Me.GroupBox1, 8, 524, 216, 30, My.Resources.msg020)
+        '
+        'GroupBox2: the port settings, hidden by Timer1's first tick
+        '
+        Put(Me.GroupBox2, "GroupBox2", Me, 4, 590, 232, 104)
+        Put(Me.Label5, "Label5", Me.GroupBox2, 8, 16, 216, 16)
+        Put(Me.Lbl_Com1, "Lbl_Com1", Me.GroupBox2, 8, 34, 104, 20)
+        Put(Me.Lbl_Com2, "Lbl_Com2", Me.GroupBox2, 116, 34, 108, 20)
+        Put(Me.Lbl_Com3, "Lbl_Com3", Me.GroupBox2, 8, 56, 104, 20)
+        Put(Me.Lbl_Com5, "Lbl_Com5", Me.GroupBox2, 116, 56, 108, 20)
+        Put(Me.Lbl_Com4, "Lbl_Com4", Me.GroupBox2, 8, 78, 216, 20)
+        For Each com As System.Windows.Forms.Label In New System.Windows.Forms.Label() {Me.Lbl_Com1, Me.Lbl_Com2, Me.Lbl_Com3, Me.Lbl_Com4, Me.Lbl_Com5}
+            Boxed(com, System.Drawing.ContentAlignment.MiddleLeft)
+        Next
+        '
+        'TabControl1: settings, steps and the trend chart
+        '
+        Put(Me.TabControl1, "TabControl1", Me, 240, 28, 776, 666)
+        Put(Me.TabPage1, "TabPage1", Me.TabControl1, 4, 22, 768, 640, "Setting")
+        Put(Me.TabPage2, "TabPage2", Me.TabControl1, 4, 22, 768, 640, My.Resources.msg709)
+        Put(Me.TabPage3, "TabPage3", Me.TabControl1, 4, 22, 768, 640, "Trend")
+        Put(Me.TabControl2, "TabControl2", Me.TabPage1, 4, 4, 420, 630)
+        Put(Me.TabControl4, "TabControl4", Me.TabPage1, 428, 4, 336, 630)
+        Put(Me.TabControl3, "TabControl3", Me.TabPage2, 4, 4, 760, 630)
+        ' TabControl2: items 1-20, 21-40, 41-60, 61-80, 81-100 (there is no 98) and 101-107 with 359.
+        Dim setPages() As System.Windows.Forms.TabPage = {Me.TabPage4, Me.TabPage5, Me.TabPage6, Me.TabPage7, Me.TabPage8, Me.TabPage9}
+        Dim rows(5) As Integer
+        For p As Integer = 0 To 5
+            Put(setPages(p), "TabPage" & (p + 4), Me.TabControl2, 4, 22, 412, 604, "Page " & (p + 1))
+        Next
+        For Each n As Integer In Enumerable.Range(1, 107).Concat({359})
+            If n = 98 Then Continue For
+            Dim p As Integer = Math.Min((n - 1) \ 20, 5)
+            Dim m As Integer = If(n < 40, n + 400, If(n < 49, n + 315, If(n < 98, n + 391, If(n = 359, 191, n + 392))))
+            Dim pct As Boolean = Array.IndexOf(New Integer() {18, 29, 30, 33, 34, 38, 101, 104, 105}, n) >= 0
+            PutRow(setPages(p), "Cmd_Set", "Lbl_", "Lbl_T", n, 6, 8 + 28 * rows(p), 220, m, If(pct, "%", ""))
+            rows(p) += 1
+        Next
+        ' TabControl4: blocks of eight items, 318-325 to 350-357.
+        Dim blocks() As System.Windows.Forms.TabPage = {Me.Block1, Me.Block2, Me.Block3, Me.Block4, Me.Block5}
+        For b As Integer = 0 To 4
+            Put(blocks(b), "Block" & (b + 1), Me.TabControl4, 4, 22, 328, 604, "Block " & (b + 1))
+            For i As Integer = 0 To 7
+                PutRow(blocks(b), "Cmd_Set", "Lbl_", "Lbl_B", 318 + 8 * b + i, 6, 8 + 28 * i, 160, _
+                    If(i = 0, {695, 703, 704, 705, 706}(b), 695 + i), If(i = 5, "%", ""))
+            Next
+        Next
+        ' TabControl3: Tab01 to Tab08, added in this order, two steps of 13 items side by side on each (Tab08 has one).
+        Dim steps() As System.Windows.Forms.TabPage = {Me.Tab01, Me.Tab02, Me.Tab03, Me.Tab04, Me.Tab05, Me.Tab06, Me.Tab07, Me.Tab08}
+        For t As Integer = 0 To 7
+            Put(steps(t), "Tab0" & (t + 1), Me.TabControl3, 4, 22, 752, 604, My.Resources.ResourceManager.GetString("msg" & (884 + t)))
+        Next
+        For s As Integer = 0 To 14
+            For i As Integer = 0 To 12
+                Dim n As Integer = 123 + 13 * s + i
+                PutRow(steps(s \ 2), "Cmd_PSet", "Lbl_P", "Lbl_PT", n, 6 + 376 * (s Mod 2), 8 + 28 * i, 200, n + 377, "")
+            Next
+        Next
+        '
+        'TabPage3: the trend chart
+        '
+        Put(Me.Label6, "Label6", Me.TabPage3, 48, 2, 400, 16)
+        Put(Me.Label8, "Label8", Me.TabPage3, 2, 14, 44, 14)
+        Put(Me.Label9, "Label9", Me.TabPage3, 2, 138, 44, 14)
+        Put(Me.Label10, "Label10", Me.TabPage3, 2, 262, 44, 14)
+        For Each y As System.Windows.Forms.Label In New System.Windows.Forms.Label() {Me.Label8, Me.Label9, Me.Label10}
+            y.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Next
+        Put(Me.PictureBox1, "PictureBox1", Me.TabPage3, 48, 20, 700, 250)
+        Me.PictureBox1.MaximumSize = New System.Drawing.Size(700, 250)
+        Me.PictureBox1.BackColor = System.Drawing.Color.White
+        Dim ticks() As System.Windows.Forms.Label = {Me.Label11, Me.Label12, Me.Label13, Me.Label14, Me.Label15, Me.Label16, _
+            Me.Label17, Me.Label18, Me.Label19, Me.Label20, Me.Label21}
+        For i As Integer = 0 To 10
+            Put(ticks(i), "Label" & (11 + i), Me.TabPage3, 48 + 70 * i - 17, 272, 34, 14)
+            ticks(i).TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Next
+        Put(Me.Label22, "Label22", Me.TabPage3, 548, 288, 200, 16)
+        Me.Label22.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Put(Me.Label_PV, "Label_PV", Me.TabPage3, 48, 292, 60, 16, "PV")
+        Put(Me.Label_SV, "Label_SV", Me.TabPage3, 112, 292, 60, 16, "SV")
+        Put(Me.Label_MV1, "Label_MV1", Me.TabPage3, 176, 292, 60, 16, "MV1")
+        Put(Me.Label_MV2, "Label_MV2", Me.TabPage3, 240, 292, 60, 16, "MV2")
+        Put(Me.Label23, "Label23", Me.TabPage3, 304, 292, 200, 16)
+        Put(Me.GroupBox3, "GroupBox3", Me.TabPage3, 4, 316, 250, 132)
+        Put(Me.Cmd_Time, "Cmd_Time", Me.GroupBox3, 8, 20, 110, 26)
+        Put(Me.Lbl_T2, "Lbl_T2", Me.GroupBox3, 122, 23, 60, 20)
+        Boxed(Me.Lbl_T2, System.Drawing.ContentAlignment.MiddleRight)
+        Put(Me.Lbl_T3, "Lbl_T3", Me.GroupBox3, 186, 25, 58, 16)
+        Put(Me.Opt_01, "Opt_01", Me.GroupBox3, 8, 54, 234, 22, "Scale 1")
+        Put(Me.Opt_02, "Opt_02", Me.GroupBox3, 8, 78, 234, 22, "Scale 2")
+        Put(Me.Opt_03, "Opt_03", Me.GroupBox3, 8, 102, 234, 22, "Scale 3")
+        Put(Me.GroupBox4, "GroupBox4", Me.TabPage3, 258, 316, 250, 132)
+        Put(Me.Cmd_SH, "Cmd_SH", Me.GroupBox4, 8, 20, 140, 26)
+        Put(Me.Lbl_High1, "Lbl_High1", Me.GroupBox4, 152, 23, 90, 20)
+        Put(Me.Cmd_SL, "Cmd_SL", Me.GroupBox4, 8, 56, 140, 26)
+        Put(Me.Lbl_Low1, "Lbl_Low1", Me.GroupBox4, 152, 59, 90, 20)
+        Put(Me.Cmd_Division, "Cmd_Division", Me.GroupBox4, 8, 92, 140, 26)
+        Put(Me.Lbl_Division1, "Lbl_Division1", Me.GroupBox4, 152, 95, 90, 20)
+        For Each v As System.Windows.Forms.Label In New System.Windows.Forms.Label() {Me.Lbl_High1, Me.Lbl_Low1, Me.Lbl_Division1}
+            Boxed(v, System.Drawing.ContentAlignment.MiddleRight)
+        Next
+        Put(Me.GroupBox5, "GroupBox5", Me.TabPage3, 512, 316, 250, 132)
+        Dim traces() As System.Windows.Forms.CheckBox = {Me.CheckBox1, Me.CheckBox2, Me.CheckBox3, Me.CheckBox4}
+        Dim colors() As System.Windows.Forms.Button = {Me.Cmd_Color1, Me.Cmd_Color2, Me.Cmd_Color3, Me.Cmd_Color4}
+        For i As Integer = 0 To 3
+            Put(traces(i), "CheckBox" & (i + 1), Me.GroupBox5, 8, 20 + 27 * i, 90, 22, {"PV", "SV", "MV1", "MV2"}(i))
+            Put(colors(i), "Cmd_Color" & (i + 1), Me.GroupBox5, 102, 18 + 27 * i, 140, 25)
+        Next
+        Put(Me.Cmd_Start1, "Cmd_Start1", Me.TabPage3, 4, 458, 150, 30)
+        Put(Me.Cmd_Start2, "Cmd_Start2", Me.TabPage3, 158, 458, 150, 30)
+        Put(Me.Lbl_Msg, "Lbl_Msg", Me.TabPage3, 314, 464, 300, 20)
+        Put(Me.Label7, "Label7", Me.TabPage3, 4, 496, 600, 16)
+        Me.Label7.Visible = False
+        '
+        'Timers
+        '
+        Me.Timer1.Enabled = True
+        Me.Timer1.Interval = 5000
+        Me.Timer_Main.Interval = 300
+        Me.Timer_Chart.Interval = 500
+        '
+        'MainDisp
+        '
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.ClientSize = New System.Drawing.Size(1020, 720)
+        Me.Controls.Add(Me.StatusStrip1)
+        Me.Controls.Add(Me.Menu1)
+        Me.MainMenuStrip = Me.Menu1
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.Name = "MainDisp"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        For Each c As Control In containers
+            c.ResumeLayout(False)
+            c.PerformLayout()
+        Next
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
+    ''' <summary>Places a control in its container with its name, bounds, tab order and first caption.</summary>
+    Private Sub Put(ByVal c As Control, ByVal name As String, ByVal parent As Control, ByVal x As Integer, ByVal y As Integer, _
+                    ByVal w As Integer, ByVal h As Integer, Optional ByVal text As String = "")
+        c.Name = name
+        c.Bounds = New System.Drawing.Rectangle(x, y, w, h)
+        c.TabIndex = parent.Controls.Count
+        c.Text = text
+        parent.Controls.Add(c)
+    End Sub
+
+    ''' <summary>A value or lamp label: white, framed, its text aligned as given.</summary>
+    Private Sub Boxed(ByVal c As System.Windows.Forms.Label, ByVal align As System.Drawing.ContentAlignment, _
+                      Optional ByVal border As System.Windows.Forms.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D)
+        c.BackColor = System.Drawing.Color.White
+        c.BorderStyle = border
+        c.TextAlign = align
+    End Sub
+
+    Private Sub PutItem(ByVal item As System.Windows.Forms.ToolStripItem, ByVal name As String, ByVal text As String)
+        item.Name = name
+        item.Text = text
+    End Sub
+
+    ''' <summary>
+    ''' One row of item n: its button (caption msg + captionNo), its value label and, where the form
+    ''' declares one, its unit label. Each control is made for the WithEvents property of its name and
+    ''' assigned through that property, so that its Handles clauses are hooked up.
+    ''' </summary>
+    Private Sub PutRow(ByVal page As Control, ByVal button As String, ByVal value As String, ByVal unit As String, ByVal n As Integer, _
+                       ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, ByVal captionNo As Integer, ByVal unitText As String)
+        Dim no As String = Format(n, "000")
+        PutNew(button & no, page, x, y, w, 24, My.Resources.ResourceManager.GetString("msg" & Format(captionNo, "000")))
+        Boxed(CType(PutNew(value & no, page, x + w + 4, y + 2, 90, 20, ""), System.Windows.Forms.Label), System.Drawing.ContentAlignment.MiddleRight)
+        PutNew(unit & no, page, x + w + 98, y + 4, 56, 18, unitText)
+    End Sub
+
+    ''' <summary>Makes the control of the WithEvents property name, sets the property and places it; Nothing if there is no such property.</summary>
+    Private Function PutNew(ByVal name As String, ByVal parent As Control, ByVal x As Integer, ByVal y As Integer, _
+                            ByVal w As Integer, ByVal h As Integer, ByVal text As String) As Control
+        Dim prop As System.Reflection.PropertyInfo = GetType(MainDisp).GetProperty(name, _
+            System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic)
+        If prop Is Nothing Then Return Nothing
+        Dim c As Control = CType(Activator.CreateInstance(prop.PropertyType), Control)
+        prop.SetValue(Me, c, Nothing)
+        Put(c, name, parent, x, y, w, h, text)
+        Return c
+    End Function
+
     Friend WithEvents Menu1 As System.Windows.Forms.MenuStrip
     Friend WithEvents Menu_File As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Menu_Upload As System.Windows.Forms.ToolStripMenuItem
