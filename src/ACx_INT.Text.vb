@@ -185,10 +185,18 @@ Partial Module ACx_INT
     End Sub
 
     ''' <summary>
-    ''' Puts the current value and the range on the dialog that edits SetNo (ACx_INT.Dialogs.vb,
-    ''' built with the dialogs).
+    ''' Label2 shows the current value and Label4 the range, as the chart buttons fill SettingDisp1
+    ''' (MainDisp.22.vb:433-437); item 101 is edited in ManualSetting, every other number in
+    ''' SettingDisp.
     ''' </summary>
-    Partial Private Sub ShowOnDialog(ByVal now As String, ByVal range As String)
+    Private Sub ShowOnDialog(ByVal now As String, ByVal range As String)
+        If SetNo = 101 Then
+            ManualSetting.Label2.Text = now
+            ManualSetting.Label4.Text = range
+        Else
+            SettingDisp.Label2.Text = now
+            SettingDisp.Label4.Text = range
+        End If
     End Sub
 
     ''' <summary>High_lim and Low_lim set to the input range of the sensor type in setdata(21).</summary>

@@ -82,7 +82,7 @@ Partial Public Class MainDisp
         bar.Show()
         For i As Integer = 12 To If(ACx_INT.ACx_Version >= 3, 359, 357)
             If (i < 109 Or i > 120) And i <> 358 Then
-                reply = Sendcomm(strAdr, "", "06", Right("0000" & Hex(CommandAdr(i)), 4), Right("0000" & Hex(setdata(i)), 4), 3)
+                reply = Sendcomm(strAdr, "", "06", Strings.Right("0000" & Hex(CommandAdr(i)), 4), Strings.Right("0000" & Hex(setdata(i)), 4), 3)
                 ACx_INT.Commstopflg = (reply = "")
                 count = count + 1
                 bar.WaitBar.Value = Math.Min(count, bar.WaitBar.Maximum)
@@ -107,7 +107,7 @@ Partial Public Class MainDisp
     Private Sub WriteOne()
         Dim n As Integer = ACx_INT.SetNo
         ACx_INT.CommState = 0
-        Dim reply As String = Sendcomm(strAdr, "", "06", Right("0000" & Hex(CommandAdr(n)), 4), Right("0000" & Hex(setdata(n)), 4), 3)
+        Dim reply As String = Sendcomm(strAdr, "", "06", Strings.Right("0000" & Hex(CommandAdr(n)), 4), Strings.Right("0000" & Hex(setdata(n)), 4), 3)
         ACx_INT.Commstopflg = (reply = "")
         If Not ReplyOK(reply, "06") Then setdata(n) = setdata2(n)
         ACx_INT.datachengeflg = True

@@ -14,6 +14,11 @@ Module Program
         LoadCommSettings()
         ShowOpening()
         LoadChartSettings()
+        ' Nothing else fills the pages while offline: they are filled once, as SelectDispItem does.
+        MainDisp.Show()
+        ACx_INT.datachengeflg = True
+        MainDisp.SelectDispItem()
+        Application.Run(MainDisp)
     End Sub
 
     ''' <summary>
