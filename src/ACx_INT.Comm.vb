@@ -59,11 +59,13 @@ Partial Module ACx_INT
             Dim got As New System.Collections.Generic.List(Of Byte)
             Dim clock As Stopwatch = Stopwatch.StartNew()
             Do
-                ACxCom.EventsCheck = True
+                ' What has arrived is taken before other events are let through, so that a timer
+                ' tick that sends meanwhile cannot take this reply.
                 got.AddRange(ACxCom.Receive())
                 reply = Decode(got.ToArray(), frame)
                 If reply <> "" Then Return reply
                 If clock.ElapsedMilliseconds >= Timeout Then Exit Do
+                ACxCom.EventsCheck = True
                 Threading.Thread.Sleep(1)
             Loop
             reply = If(got.Count > 0, Garbled, "")
