@@ -10,7 +10,7 @@ Partial Public Class MainDisp
     Private commBusy As Boolean
 
     Private Sub Timer_Comm_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer_Comm.Tick
-        If ACx_INT.monitorEnd Then
+        If ACx_INT.monitorEnd Or IsDisposed Then
             Timer_Comm.Enabled = False
         ElseIf Not commBusy Then
             ' Sendcomm lets events through while it waits; a tick then must not start again.
