@@ -55,7 +55,10 @@ Partial Module ACx_INT
     ''' <summary>
     ''' Check Operating Mode, Set Type: keeps the present values in MonOPUSE_old1 and
     ''' MonSETTYPE_Old1, then reads the option word, the setting type and the version from the
-    ''' controller. PRS_flg is set only when all three answered; otherwise nothing changes.
+    ''' controller. PRS_flg is set only when all three answered; otherwise nothing changes. The
+    ''' version is item 120, so setdata(120) takes it too: Menu_Save sets ACx_Version again from
+    ''' setdata(120), and with 0 there a file saved in standby (347 values) left ACx_Version 0, so
+    ''' File > Load read it back as 346 values.
     ''' </summary>
     Public Sub PRSCheck()
         Dim opuse, settype, version As Short
@@ -66,6 +69,7 @@ Partial Module ACx_INT
             MonOPUSE = opuse
             MonSETTYPE = settype
             MonVERSION = version
+            setdata(120) = version
             ACx_Version = VersionBand(version)
             ACx15Aflg = (MonOPUSE And &H4000) = &H4000
             PRS_flg = True
