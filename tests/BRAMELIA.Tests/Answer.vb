@@ -6,6 +6,8 @@ Imports System.Reflection
 ''' Answers the message boxes and dialogs that a test's call opens, from a timer on the test's
 ''' thread: a message box is closed with the given result and its text kept in Texts; any other
 ''' modal window is handed once to onDialog (which clicks its buttons), or closed like a message box.
+''' onDialog runs after the tick, from the dialog's message loop: Mono's timer does not tick again
+''' inside its own tick, so a message box that a click there opened would never be answered.
 ''' </summary>
 Friend Class Answer
     Implements IDisposable
@@ -30,7 +32,7 @@ Friend Class Answer
                 Texts.Add(CStr(text.GetValue(f)))
                 f.DialogResult = result
             ElseIf onDialog IsNot Nothing Then
-                If handed.Add(f) Then onDialog(f)
+                If handed.Add(f) Then f.BeginInvoke(onDialog, f)
             Else
                 f.DialogResult = result
             End If
