@@ -101,7 +101,7 @@ Partial Module ACx_INT
     Public Chart_color_SV As Integer = &HFF0000         'blue
     Public Chart_color_MV1 As Integer = &H8000          'green
     Public Chart_color_MV2 As Integer = &HFF00FF        'magenta
-    Public Chart_Xmode As Integer
+    Public Chart_Xmode As Integer = 2                   'Opt_03: one point a span, 700 of them
     Public Chart_Xtime As Integer = 1
     Public Chart_YSH As Integer = 400
     Public Chart_YSL As Integer

@@ -16,7 +16,8 @@ Partial Public Class MainDisp
         ACx_INT.path = System.Windows.Forms.Application.StartupPath
 
         'ドライブとパスを変更
-        ChDrive(My.Application.Info.DirectoryPath)  'ドライブを変更 
+        ' Only where paths carry a drive letter (C:\); under Mono on Linux ChDrive throws on "/".
+        If IO.Path.VolumeSeparatorChar <> IO.Path.DirectorySeparatorChar Then ChDrive(My.Application.Info.DirectoryPath)  'ドライブを変更 
         ChDir(My.Application.Info.DirectoryPath)    'パスを変更
 
         'パス名作成

@@ -23,15 +23,16 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
             container.Add(Me)
         End Sub
 
-        ''' <summary>The form's client area as it stands on the screen.</summary>
+        ''' <summary>
+        ''' The form's client area as it stands on the screen, copied from the screen: Mono's
+        ''' DrawToBitmap paints the form alone, without its controls, and neither keeps what was
+        ''' drawn with CreateGraphics (the trend chart).
+        ''' </summary>
         Public Shared Function Capture(form As Form) As Bitmap
-            Dim whole As New Bitmap(form.Width, form.Height)
-            form.DrawToBitmap(whole, New Rectangle(0, 0, form.Width, form.Height))
-            Dim origin As Point = form.PointToScreen(Point.Empty)
-            Dim offset As New Point(origin.X - form.Left, origin.Y - form.Top)
-            If offset.X < 0 OrElse offset.Y < 0 OrElse offset.X + form.ClientSize.Width > form.Width Then offset = Point.Empty
-            Dim client As Bitmap = whole.Clone(New Rectangle(offset, form.ClientSize), whole.PixelFormat)
-            whole.Dispose()
+            Dim client As New Bitmap(form.ClientSize.Width, form.ClientSize.Height)
+            Using g As Graphics = Graphics.FromImage(client)
+                g.CopyFromScreen(form.PointToScreen(Point.Empty), Point.Empty, form.ClientSize)
+            End Using
             Return client
         End Function
 
