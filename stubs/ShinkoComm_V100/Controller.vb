@@ -30,10 +30,10 @@ Namespace ShinkoComm_V100
             For item As Integer = &H99F To &HAFA        ' the program's settings 12 to 359
                 Registers(item.ToString("X4")) = 0
             Next
-            Registers("0A00") = 253                     ' PV (setting 109): 25.3
+            Registers("0A00") = 253                     ' PV (setting 109): 253 with input type 0
             Registers("0A01") = 456                     ' MV1 (110): 45.6 %
             Registers("0A02") = 120                     ' MV2 (111): 12.0 %
-            Registers("0A03") = 300                     ' SV (112): 30.0
+            Registers("0A03") = 300                     ' SV (112): 300
             Registers("0A06") = &H1                     ' status 1 (115): OUT1 on
             Registers("0A07") = &H1                     ' status 2 (116): DI1 on
             Registers("0A0B") = 270                     ' version word (120)
