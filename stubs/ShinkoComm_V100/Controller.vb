@@ -4,8 +4,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports System.Collections.Generic
-Imports System.Linq
 Imports System.Text
 
 Namespace ShinkoComm_V100
