@@ -76,14 +76,12 @@ Partial Public Class MainDisp
     Private Sub WriteAll()
         Dim bar As New ReadDisp
         Dim count As Integer
-        Dim reply As String
         Timer_Main.Enabled = False
         ACx_INT.CommState = 0
         bar.Show()
         For i As Integer = 12 To If(ACx_INT.ACx_Version >= 3, 359, 357)
             If (i < 109 Or i > 120) And i <> 358 Then
-                reply = Sendcomm(strAdr, "", "06", Strings.Right("0000" & Hex(CommandAdr(i)), 4), Strings.Right("0000" & Hex(setdata(i)), 4), 3)
-                ACx_INT.Commstopflg = (reply = "")
+                WriteSetting(i)
                 count = count + 1
                 bar.WaitBar.Value = Math.Min(count, bar.WaitBar.Maximum)
                 If BulkStopped() Then Exit For
@@ -107,11 +105,16 @@ Partial Public Class MainDisp
     Private Sub WriteOne()
         Dim n As Integer = ACx_INT.SetNo
         ACx_INT.CommState = 0
-        Dim reply As String = Sendcomm(strAdr, "", "06", Strings.Right("0000" & Hex(CommandAdr(n)), 4), Strings.Right("0000" & Hex(setdata(n)), 4), 3)
-        ACx_INT.Commstopflg = (reply = "")
-        If Not ReplyOK(reply, "06") Then setdata(n) = setdata2(n)
+        If Not WriteSetting(n) Then setdata(n) = setdata2(n)
         ACx_INT.datachengeflg = True
     End Sub
+
+    ''' <summary>Writes setdata(n) to the controller; True when it accepted. Commstopflg tells a silent line.</summary>
+    Private Function WriteSetting(ByVal n As Integer) As Boolean
+        Dim reply As String = Sendcomm(strAdr, "", "06", Strings.Right("0000" & Hex(CommandAdr(n)), 4), Strings.Right("0000" & Hex(setdata(n)), 4), 3)
+        ACx_INT.Commstopflg = (reply = "")
+        Return ReplyOK(reply, "06")
+    End Function
 
     ''' <summary>A bulk exchange ends on no reply, Cancel, going offline or the end of the program.</summary>
     Private Function BulkStopped() As Boolean

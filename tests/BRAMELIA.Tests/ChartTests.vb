@@ -7,13 +7,6 @@ Imports Microsoft.VisualBasic.PowerPacks.Printing
 Public Class ChartTests
 
     ''' <summary>Goes online against the stand-in as the program does: standby, the ONLINE button, the read.</summary>
-    Private Shared Sub GoOnline(ByVal form As MainDisp)
-        ACx_INT.ACxCom = New shkComm()
-        ACx_INT.StandbyCheck()
-        form.Cmd_ONLINE.PerformClick()
-        form.CommProc()
-    End Sub
-
     Private Shared Sub Reset(ByVal form As MainDisp)
         form.Dispose()
         If ACx_INT.ACxCom IsNot Nothing Then ACx_INT.ACxCom.PortClose()
@@ -37,7 +30,8 @@ Public Class ChartTests
         Try
             form.Show()
             form.TabControl1.SelectedTab = form.TabPage3
-            GoOnline(form)
+            ACx_INT.ACxCom = New shkComm()
+            OnlineTests.GoOnline(form)
             form.CheckBox1.Checked = False
             form.CheckBox2.Checked = False
             form.CheckBox3.Checked = False
@@ -94,7 +88,8 @@ Public Class ChartTests
             form.CheckBox1.Checked = True
             form.CheckBox2.Checked = True
             form.CheckBox3.Checked = False
-            GoOnline(form)
+            ACx_INT.ACxCom = New shkComm()
+            OnlineTests.GoOnline(form)
             form.Cmd_Start1.PerformClick()
             form.Chart_Logging()
             logFile = form.Label7.Text

@@ -35,7 +35,7 @@ Public Class OnlineTests
     End Function
 
     ''' <summary>Standby, then Online as the button does it, then the full read it asks for.</summary>
-    Private Sub GoOnline()
+    Friend Shared Sub GoOnline(ByVal form As MainDisp)
         Assert.True(ACx_INT.StandbyCheck())
         form.Cmd_ONLINE.PerformClick()
         Assert.True(ACx_INT.onlineflg)
@@ -46,7 +46,7 @@ Public Class OnlineTests
     Public Sub GoingOnlineShowsTheControllersPVAndSV()
         Controller.Instance.Registers(Item(109)) = 251
         Controller.Instance.Registers(Item(112)) = 300
-        GoOnline()
+        GoOnline(form)
         For i As Integer = 0 To 12
             form.ReadPara()
         Next
@@ -63,7 +63,7 @@ Public Class OnlineTests
 
     <Fact>
     Public Sub UploadBringsAControllerValueOntoTheWindow()
-        GoOnline()
+        GoOnline(form)
         Controller.Instance.Registers(Item(22)) = 150
         Using New Answer(DialogResult.Yes)
             form.Menu_Upload.PerformClick()
@@ -96,7 +96,7 @@ Public Class OnlineTests
 
     <Fact>
     Public Sub AnEditMadeOnlineReachesTheController()
-        GoOnline()
+        GoOnline(form)
         Using New Answer(DialogResult.OK, Sub(f)
                                                Dim dialog As SettingDisp = f
                                                dialog.DispSetdata.Text = "275"
