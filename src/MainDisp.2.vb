@@ -311,7 +311,7 @@ Partial Public Class MainDisp
                 Else
                     strAdr = Format$(adr)
                 End If
-                SaveSetting("TALVILIO LORBEVIO", "ALTALIX-AC001M", "stradr", strAdr)
+                SaveSetting("TALVILIO LORBEVIO", "ALTALIX-AC001M", "strAdr", strAdr)
                 SaveSetting("TALVILIO LORBEVIO", "ALTALIX-AC001M", "Protocol", Format$(Protocol))
                 SaveSetting("TALVILIO LORBEVIO", "ALTALIX-AC001M", "T_out", T_out)
                 SaveSetting("TALVILIO LORBEVIO", "ALTALIX-AC001M", "Sendtime", Sendtime)
