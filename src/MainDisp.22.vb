@@ -270,6 +270,13 @@ Partial Public Class MainDisp
                     StatusLabel3.Text = My.Resources.msg106
                     StatusLabel4.Text = My.Resources.msg087
                     Menu_Trace.Checked = True
+
+                    ' All four traces are flagged to restart whenever charting starts.
+                    ACx_INT.restartflg1 = True
+                    ACx_INT.restartflg2 = True
+                    ACx_INT.restartflg3 = True
+                    ACx_INT.restartflg4 = True
+
                     If Timer_Chart.Enabled = False Then
                         Timer_Chart.Enabled = True
                     End If

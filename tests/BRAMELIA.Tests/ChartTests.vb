@@ -80,7 +80,7 @@ Public Class ChartTests
     <Fact>
     Public Sub TraceTickLogsTimeAndMonitoredValuesToCsv()
         Dim form As MainDisp = Global.BRAMELIA.My.MyProject.Forms.MainDisp
-        Dim logFile As String = ""
+        Dim logFile As String = "", secondLog As String = ""
         Try
             IO.Directory.CreateDirectory(IO.Path.Combine(My.Application.Info.DirectoryPath, "Logging"))
             form.Show()
@@ -99,9 +99,19 @@ Public Class ChartTests
             Assert.True(IsDate(fields(1).Trim(""""c)), lines(2))
             Assert.Equal({"""" & ACx_INT.MakeTextdata(109) & """", """" & ACx_INT.MakeTextdata(112) & """"}, fields.Skip(2))
             Assert.Equal("253", ACx_INT.MakeTextdata(109))
+
+            ' Stopped and started again from Online > Trace a second later: a log file of its own.
+            form.Menu_Trace.PerformClick()
+            Threading.Thread.Sleep(1100)
+            form.Menu_Trace.PerformClick()
+            form.Chart_Logging()
+            secondLog = form.Label7.Text
+            Assert.NotEqual(logFile, secondLog)
+            Assert.Equal("""Date"",""Time"",""PV"",""SV""", IO.File.ReadAllLines(secondLog)(1))
         Finally
             Reset(form)
             If logFile <> "" Then IO.File.Delete(logFile)
+            If secondLog <> "" AndAlso secondLog <> logFile Then IO.File.Delete(secondLog)
         End Try
     End Sub
 
