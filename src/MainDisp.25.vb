@@ -86,9 +86,11 @@ Partial Public Class MainDisp
                     End If
                 ElseIf addtim < nowtime Then
                     ' With timeflg2 set, addtim has already wrapped into the next day, so a
-                    ' smaller addtim is not overdue and the tick is skipped. Without this check,
-                    ' every tick before midnight would log.
-                    If timeflg2 = False Then
+                    ' smaller addtim is not overdue before midnight, while nowtime is still at or
+                    ' past the time it was scheduled at (addtim + 86400 - Nextadd), and the tick
+                    ' is skipped. Without this check, every tick before midnight would log. After
+                    ' midnight a missed due second is overdue like any other.
+                    If timeflg2 = False Or nowtime < addtim + 86400 - Nextadd Then
                         ' A missed due second logs now and reschedules from the current time, so
                         ' missed intervals are not caught up.
                         addtim = nowtime + Nextadd

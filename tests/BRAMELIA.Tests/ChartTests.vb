@@ -108,6 +108,13 @@ Public Class ChartTests
             secondLog = form.Label7.Text
             Assert.NotEqual(logFile, secondLog)
             Assert.Equal("""Date"",""Time"",""PV"",""SV""", IO.File.ReadAllLines(secondLog)(1))
+
+            ' A due time that wrapped past midnight and whose second was missed logs once the day
+            ' has turned (addtim a little behind the clock, timeflg2 still set).
+            ACx_INT.addtim = Now.Hour * 3600 + Now.Minute * 60 + Now.Second - 2
+            ACx_INT.timeflg2 = True
+            form.Chart_Logging()
+            Assert.Equal(4, IO.File.ReadAllLines(secondLog).Length)
         Finally
             Reset(form)
             If logFile <> "" Then IO.File.Delete(logFile)
