@@ -196,8 +196,10 @@ Public Class ManualSetting
             ' The buffer is not updated here; KeyPress is not marked handled, so the text box
             ' inserts the character itself.
             Case "-"c
+            ' A second point is swallowed, as the point button does.
             Case "."c
                 If ACx_INT.DP = True Then
+                    e.Handled = True
                     Exit Sub
                 Else
                     ACx_INT.DP = True

@@ -499,10 +499,12 @@ Public Class SettingDisp
             Case "-"c
 
             ' Only sets DP. The point reaches the text box through its own default handling, not
-            ' through ChangeData.
+            ' through ChangeData. A second point is swallowed, as the point button does.
             Case "."c
                 If DP = False Then
                     DP = True
+                Else
+                    e.Handled = True
                 End If
             ' Enter or "l" confirms. Unlike the OK button, this path stores the value without
             ' updating the dependent limits for SetNo 22 or 23.

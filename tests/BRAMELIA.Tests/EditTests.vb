@@ -40,6 +40,13 @@ Public Class EditTests
         GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(button, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Presses a key in a dialog's entry box; gives whether the handler kept it from the box.</summary>
+    Private Shared Function KeyHandled(ByVal box As TextBox, ByVal key As Char) As Boolean
+        Dim args As New KeyPressEventArgs(key)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {args})
+        Return args.Handled
+    End Function
+
     ''' <summary>Answers Mono's file dialog: the path typed as the file name, then Open or Save.</summary>
     Private Shared Sub ChooseFile(ByVal dialog As Form, ByVal path As String)
         dialog.Controls.OfType(Of ComboBox)().Single(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
@@ -55,16 +62,20 @@ Public Class EditTests
         ACx_INT.setdata(123) = 500
         ACx_INT.setdata(318) = 500
         Dim shown As String = ""
+        Dim pointsHandled As String = ""
         Using a As New Answer(DialogResult.OK, Sub(f)
                                                    Dim d As SettingDisp = f
                                                    shown = d.Label2.Text & " | " & d.Label4.Text
                                                    d.Button3.PerformClick() : d.Button10.PerformClick() : d.Button10.PerformClick()
+                                                   ' A point typed on the keyboard goes into the box; a second one does not.
+                                                   pointsHandled = KeyHandled(d.DispSetdata, "."c) & " " & KeyHandled(d.DispSetdata, "."c)
                                                    d.OK.PerformClick()
                                                End Sub)
             Click(form.Cmd_Set022)
             Assert.Empty(a.Texts)
         End Using
         Assert.Equal("0 | -200 to 1370", shown)
+        Assert.Equal("False True", pointsHandled)
         Assert.Equal(300, ACx_INT.setdata(22))
         For Each n As Integer In {81, 85, 79, 123, 318}
             Assert.True(ACx_INT.setdata(n) = 300, "setdata(" & n & ") = " & ACx_INT.setdata(n))
@@ -131,16 +142,19 @@ Public Class EditTests
     Public Sub ValueInManualSettingReachesSetdataAndTheLabel()
         ' Item 101, in % with one decimal: "50.5" is kept as 505.
         Dim shown As String = ""
+        Dim secondPointHandled As Boolean
         Using a As New Answer(DialogResult.OK, Sub(f)
                                                    Dim d As ManualSetting = f
                                                    shown = d.Label2.Text & " | " & d.Label4.Text
                                                    d.Button5.PerformClick() : d.Button10.PerformClick() : d.Button13.PerformClick() : d.Button5.PerformClick()
+                                                   secondPointHandled = KeyHandled(d.DispSetdata, "."c)
                                                    d.OK.PerformClick()
                                                End Sub)
             Click(form.Cmd_Set101)
             Assert.Empty(a.Texts)
         End Using
         Assert.Equal("0.0 | -5.0 to 105.0", shown)
+        Assert.True(secondPointHandled)
         Assert.Equal(505, ACx_INT.setdata(101))
         Assert.Equal("50.5", form.Lbl_101.Text)
     End Sub
