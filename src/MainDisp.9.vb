@@ -127,7 +127,7 @@ Partial Public Class MainDisp
 			ACx_INT.VisibleSet(18) = False
 			ACx_INT.VisibleSet(19) = False
 			ACx_INT.VisibleSet(20) = False
-			ACx_INT.VisibleSet(31) = False
+			ACx_INT.VisibleSet(31) = True
 			
 			Lbl_012.Visible = False
 			Lbl_016.Visible = False

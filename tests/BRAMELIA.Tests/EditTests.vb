@@ -82,6 +82,8 @@ Public Class EditTests
         Next n
         Assert.Equal("300", form.Lbl_022.Text)
         Assert.Equal("300", form.Lbl_081.Text)
+        ' setdata(319) is 0: item 31 stands in for 12 and 16 to 20, and is flagged as shown.
+        Assert.True(ACx_INT.VisibleSet(31))
 
         ' 2000 is above the input range: refused with msg025, the dialog stays open until Cancel.
         Using a As New Answer(DialogResult.OK, Sub(f)
