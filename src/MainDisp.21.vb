@@ -568,8 +568,10 @@ Partial Public Class MainDisp
                     End If
                 End If
             Catch ex As System.Exception
-                ' On an exception only the start folder is reset, and no message is shown.
+                ' On an exception the file is closed, the start folder reset and msg051 shown.
+                FileClose()
                 .InitialDirectory = My.Application.Info.DirectoryPath & "\Setdata\"
+                MsgBox(My.Resources.msg051)
             End Try
             ' Both save paths leave through Exit Sub after Buttonflg was already cleared. This
             ' line runs when the dialog is cancelled or after an exception.

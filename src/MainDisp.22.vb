@@ -12,6 +12,10 @@ Partial Public Class MainDisp
         Dim flNo As Integer                'FILE No
         Dim i As Integer                   'LOOP COUNTER
         Dim res As System.Windows.Forms.DialogResult
+        ' What a file that cannot be read to its end gives back.
+        Dim savedSetdata() As Short = ACx_INT.setdata.Clone()
+        Dim savedVersion As Integer = ACx_INT.ACx_Version
+        Dim savedOPUSE As Integer = ACx_INT.MonOPUSE
 
         ' Loading is refused while online, so a file cannot overwrite setdata during
         ' communication.
@@ -116,7 +120,12 @@ Partial Public Class MainDisp
                         SelectDispItem()
                     End If
                 Catch ex As Exception
+                    FileClose()
+                    savedSetdata.CopyTo(ACx_INT.setdata, 0)
+                    ACx_INT.ACx_Version = savedVersion
+                    ACx_INT.MonOPUSE = savedOPUSE
                     .InitialDirectory = My.Application.Info.DirectoryPath & "\Setdata\"
+                    MsgBox(My.Resources.msg019)
                 End Try
             End With
 

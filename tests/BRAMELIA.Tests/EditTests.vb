@@ -237,6 +237,33 @@ Public Class EditTests
     End Sub
 
     <Fact>
+    Public Sub FileThatCannotBeWrittenOrReadToItsEndSaysSoAndChangesNothing()
+        ' Save into a folder no file can be made in: msg051.
+        Using a As New Answer(DialogResult.Yes, Sub(f) ChooseFile(f, "/proc/EditTests.tdf"))
+            form.Menu_Save.PerformClick()
+            Assert.Equal({Msg(51)}, a.Texts)
+        End Using
+
+        ' A file cut short after 200 values (past the version, 120): msg019, and setdata as it was.
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "EditTests.tdf")
+        IO.File.WriteAllLines(path, Enumerable.Repeat("1", 200))
+        ACx_INT.setdata(12) = 7
+        ACx_INT.setdata(120) = 270
+        ACx_INT.ACx_Version = 3
+        Try
+            Using a As New Answer(DialogResult.OK, Sub(f) ChooseFile(f, path))
+                form.Menu_Load.PerformClick()
+                Assert.Equal({Msg(19)}, a.Texts)
+            End Using
+        Finally
+            IO.File.Delete(path)
+        End Try
+        Assert.Equal(7S, ACx_INT.setdata(12))
+        Assert.Equal(270S, ACx_INT.setdata(120))
+        Assert.Equal(3, ACx_INT.ACx_Version)
+    End Sub
+
+    <Fact>
     Public Sub BitChangedInOpsetChangesMonOPUSEAndTheWindow()
         ' &H1000 has no box and is kept; &H100 (OUT2 and MV2) shows the MV2 row and the OUT2 lamp.
         ACx_INT.MonOPUSE = &H1000
