@@ -413,6 +413,7 @@ Partial Public Class MainDisp
             g.DrawLine(Drawing.Pens.Silver, _
                         i * 70, 0, i * 70, 250)
         Next i
+        g.Dispose()
 
         ' Label k (0 to 10) shows Lbl_T2 × k × MaximumSize.Width / divisor, where the divisor is
         ' 27000, 1800 or 600 for Opt_01, Opt_02 or Opt_03. With Lbl_T2 = 1, width 700 and Opt_03,

@@ -328,6 +328,16 @@ Partial Public Class MainDisp
             Next
         End If
 
+        ' The graphics object, brushes and pens made above hold GDI handles; a paint runs often.
+        g.Dispose()
+        myBrush.Dispose()
+        myBrush1.Dispose()
+        myBrush2.Dispose()
+        myBrush3.Dispose()
+        pen.Dispose()
+        pen1.Dispose()
+        pen2.Dispose()
+        pen3.Dispose()
     End Sub
 #End Region
 End Class
