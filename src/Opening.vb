@@ -2,8 +2,8 @@ Public Class Opening
     Private Sub Opening_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Beep()
         ACx_INT.Port = GetSetting("TALVILIO LORBEVIO", "ALTALIX-AC001M", "Port", "COM1")
-        ' Only the single character after "COM" is read, e.g. "COM3" gives 3.
-        ACx_INT.PortNo = Val(Mid(ACx_INT.Port, 4, 1))
+        ' The number after "COM" is read, e.g. "COM3" gives 3 and "COM12" gives 12.
+        ACx_INT.PortNo = Val(Mid(ACx_INT.Port, 4))
     End Sub
 
     Private Sub Opening_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
