@@ -24,7 +24,9 @@ Partial Public Class MainDisp
         Path = My.Application.Info.DirectoryPath & "\Logging\"
         ' Fields are not zero-padded, so 9:07:02 on day 5 of month 3 gives "..._3_5_9_7_2.csv".
         ' Names do not sort by time, and two calls in the same second return the same name.
-        Name = Path & Now.Year & "_" & Now.Month & "_" & Now.Day & "_" & Now.Hour & "_" & Now.Minute & "_" & Now.Second & ".csv"
+        ' The clock is read once, so all six fields come from the same instant.
+        Dim t As Date = Now
+        Name = Path & t.Year & "_" & t.Month & "_" & t.Day & "_" & t.Hour & "_" & t.Minute & "_" & t.Second & ".csv"
 
         Return (Name)
 
