@@ -36,7 +36,7 @@ Partial Public Class MainDisp
                 Lbl_T005.Text = My.Resources.msg091 '開閉栓<切替位置5>
                 LoadResString3(5) = Lbl_T005.Text
                 Lbl_T006.Text = My.Resources.msg091 '流動産度
-                LoadResString3(6) = Lbl_T001.Text
+                LoadResString3(6) = Lbl_T006.Text
                 Lbl_T007.Text = My.Resources.msg091 '開閉栓<切替位置7>
                 LoadResString3(7) = Lbl_T007.Text
                 Lbl_T008.Text = My.Resources.msg091 '開閉栓<切替位置8>
@@ -536,7 +536,7 @@ Partial Public Class MainDisp
                 Lbl_T005.Text = My.Resources.msg092 '開閉栓<切替位置5>
                 LoadResString3(5) = Lbl_T005.Text
                 Lbl_T006.Text = My.Resources.msg092 '流動産度
-                LoadResString3(6) = Lbl_T001.Text
+                LoadResString3(6) = Lbl_T006.Text
                 Lbl_T007.Text = My.Resources.msg092 '開閉栓<切替位置7>
                 LoadResString3(7) = Lbl_T007.Text
                 Lbl_T008.Text = My.Resources.msg092 '開閉栓<切替位置8>
@@ -1009,7 +1009,7 @@ Partial Public Class MainDisp
                 Lbl_T005.Text = "" '開閉栓<切替位置5>
                 LoadResString3(5) = Lbl_T005.Text
                 Lbl_T006.Text = "" '流動産度
-                LoadResString3(6) = Lbl_T001.Text
+                LoadResString3(6) = Lbl_T006.Text
                 Lbl_T007.Text = "" '開閉栓<切替位置7>
                 LoadResString3(7) = Lbl_T007.Text
                 Lbl_T008.Text = "" '開閉栓<切替位置8>
