@@ -506,9 +506,9 @@ Public Class SettingDisp
                 Else
                     e.Handled = True
                 End If
-            ' Enter or "l" confirms. Unlike the OK button, this path stores the value without
-            ' updating the dependent limits for SetNo 22 or 23.
-            Case Chr(13), "l"c
+            ' Enter confirms. Unlike the OK button, this path stores the value without updating
+            ' the dependent limits for SetNo 22 or 23.
+            Case Chr(13)
                 If Setdecmflg = True Then
                     If DecimalPoint <> 0 Then
                         datast = temp.Length()

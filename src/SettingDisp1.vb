@@ -133,7 +133,7 @@ Public Class SettingDisp1
                 data1 = ChangeData.Text + key
                 ChangeData.Text = data1
             ' Enter commits with the same checks as the OK button.
-            Case CChar(Chr(Keys.Enter)), CChar(Chr(Keys.Separator))
+            Case CChar(Chr(Keys.Enter))
 
                 If DispSetdata.Text.Contains(".") Then
 
