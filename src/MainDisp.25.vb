@@ -82,7 +82,7 @@ Partial Public Class MainDisp
                         End If
                         timeflg1 = True
                     Else
-                        Exit Sub
+                        GoTo release
                     End If
                 ElseIf addtim < nowtime Then
                     ' With timeflg2 set, addtim has already wrapped into the next day, so a
@@ -101,12 +101,12 @@ Partial Public Class MainDisp
                         timeflg1 = True
                     Else
                         timeflg1 = False
-                        Exit Sub
+                        GoTo release
                     End If
                 Else
                     ' Not yet due. Clearing timeflg1 lets the due second log on its first tick.
                     timeflg1 = False
-                    Exit Sub
+                    GoTo release
                 End If
                 '次の時刻の計算(END)----------------------------------------
 
@@ -652,6 +652,18 @@ Partial Public Class MainDisp
                 Beep()
             End If
         End If 'End If ChartStartflg = True
+release:
+        ' The graphics object, pens and brushes made at the top hold GDI handles, and the chart
+        ' timer calls this routine on every tick, so every way out of it passes here.
+        ChartGRAF.Dispose()
+        PVbrush.Dispose()
+        PVpen.Dispose()
+        SVbrush.Dispose()
+        SVpen.Dispose()
+        MV1brush.Dispose()
+        MV1pen.Dispose()
+        MV2brush.Dispose()
+        MV2pen.Dispose()
         Exit Sub
 pass:
         ' Error 75, a path or file access error, shows msg054. Error 9, subscript out of range
@@ -659,11 +671,12 @@ pass:
         ' Any other error shows msg055.
         If Err.Number = 75 Then
             MessageBox.Show(My.Resources.msg054)
-            Exit Sub
+            Resume release
         ElseIf Err.Number = 9 Then '” 0 row over   ⇒ 表示なし
-            Exit Sub
+            Resume release
         End If
         MessageBox.Show(My.Resources.msg055) 'any MONITOR error ｓhow massagebox
+        Resume release
     End Sub
 
 End Class
