@@ -95,7 +95,7 @@ Partial Module ACx_INT
                 dec = 1 : lo = -50 : hi = 1050
             Case 117, 118                                   'CT電流
                 dec = 1
-            Case 97                                         'divides the deviation (MainDisp.4.vb:142)
+            Case 97                                         'divides the deviation (SelectDispItem)
                 lo = 1
             Case 13, 89, 90, 319, 327, 335, 343, 351
                 dec = SensorDecimals()
@@ -109,8 +109,8 @@ Partial Module ACx_INT
     End Sub
 
     ''' <summary>
-    ''' Decimals of a value in the PV unit, by the attribute rule the dialogs use (SettingDisp.vb
-    ''' 169-187): DC inputs by setdata(24), 4 for any value above 3; one for the types in tenths.
+    ''' Decimals of a value in the PV unit, by the attribute rule the dialogs use (SettingDisp's
+    ''' MyBtn_Click): DC inputs by setdata(24), 4 for any value above 3; one for the types in tenths.
     ''' </summary>
     Private Function SensorDecimals() As Integer
         Select Case setdata(21) - 1
@@ -186,7 +186,7 @@ Partial Module ACx_INT
 
     ''' <summary>
     ''' Label2 shows the current value and Label4 the range, as the chart buttons fill SettingDisp1
-    ''' (MainDisp.22.vb:433-437); item 101 is edited in ManualSetting, every other number in
+    ''' (Cmd_SH_Click and Cmd_SL_Click); item 101 is edited in ManualSetting, every other number in
     ''' SettingDisp.
     ''' </summary>
     Private Sub ShowOnDialog(ByVal now As String, ByVal range As String)

@@ -206,7 +206,7 @@ Public Class EditTests
             If i <> 120 Then ACx_INT.setdata(i) = CShort((i * 37) Mod 2000 - 500)
         Next i
         ' Input type K, whole degrees; the display writes setdata(100) from MonSTATUS2
-        ' (AUTO_MANUALDisplay, MainDisp.9.vb).
+        ' (AUTO_MANUALDisplay, MainDisp.ItemDisplay3.vb).
         ACx_INT.setdata(21) = 0
         ACx_INT.setdata(100) = 0
         Dim opuse As Integer = ACx_INT.MonOPUSE

@@ -113,7 +113,7 @@ Public Class TextTests
         ACx_INT.Limitchk_sensor()
         Assert.Equal(-3278, ACx_INT.Low_lim)
         Assert.Equal(7520, ACx_INT.High_lim)
-        ' SelectDisp stores the limits and their span as Short (SelectDisp.vb:436-446).
+        ' SelectDisp stores the limits and their span as Short (SelectDisp's Button1_Click).
         For t As Short = 0 To 43
             ACx_INT.setdata(21) = t
             ACx_INT.Limitchk_sensor()

@@ -1,4 +1,0 @@
-Partial Class MainDisp
-    Inherits System.Windows.Forms.Form
-
-End Class
