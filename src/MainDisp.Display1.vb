@@ -254,7 +254,7 @@ Partial Public Class MainDisp
 		LoadResString2(342) = Lbl_359.Text
 
 		'運転時の表示
-		Dim SMsw, SMsw2 As Short
+		Dim SMsw As Short
 
 		' When bit &H1000 of MonSTATUS2 is set, only AddDisplay runs. None of the SM or Del
 		' routines are called in that case.

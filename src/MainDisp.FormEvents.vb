@@ -364,7 +364,6 @@ Partial Public Class MainDisp
     ''----------------------------------------------------------------------
     Private Sub Cmd_ONLINE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd_ONLINE.Click
         Dim ret As Short
-        Dim ret1, ret2, ret3, ret4 As Short
         '  Check stanbyflg
         If stanbyflg = False Then
             MsgBox(My.Resources.msg007, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical, My.Resources.msg003)
@@ -462,8 +461,8 @@ Partial Public Class MainDisp
                         'Setting Value Change in Progress
                         If datachengeflg2 Then
                             '  Was online ? Yes ---- Chk Set Data ======================= ###121120
-                            ret3 = MsgBox(My.Resources.msg082, MsgBoxStyle.Question + MsgBoxStyle.YesNo, My.Resources.msg003)
-                            If ret3 = System.Windows.Forms.DialogResult.Yes Then
+                            ret = MsgBox(My.Resources.msg082, MsgBoxStyle.Question + MsgBoxStyle.YesNo, My.Resources.msg003)
+                            If ret = System.Windows.Forms.DialogResult.Yes Then
                                 Cmd_ONLINE.Text = My.Resources.msg021
                                 Lbl_ONLINE.Text = My.Resources.msg020
                                 Lbl_ONLINE.BackColor = System.Drawing.Color.Aqua
@@ -509,8 +508,8 @@ Partial Public Class MainDisp
             Else
                 ' Check ChartStart
                 If ChartStartflg Then
-                    ret4 = MsgBox(My.Resources.msg037, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, My.Resources.msg003)
-                    If ret4 = System.Windows.Forms.DialogResult.Yes Then
+                    ret = MsgBox(My.Resources.msg037, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, My.Resources.msg003)
+                    If ret = System.Windows.Forms.DialogResult.Yes Then
                         timeflg1 = False
                         timeflg2 = False
                         Lbl_Msg.Text = My.Resources.msg107

@@ -50,8 +50,6 @@ Partial Public Class MainDisp
     End Sub
 
     Public Sub MemorySet()
-        Dim cnt As Short
-
         ACx_INT.EIMemory = 0
         ' Only a value of exactly 1 counts, so EIMemory ends in the range 0 to 4.
         If ACx_INT.setdata(40) = 1 Then

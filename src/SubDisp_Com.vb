@@ -120,7 +120,6 @@ Public Class SubDisp_Com
         End If
 
         '-----------PORT---START----------
-        Dim i As Integer
         'Port
         Select Case ComboBox1.SelectedIndex
             Case 0
@@ -163,7 +162,6 @@ Public Class SubDisp_Com
             Case Else
                 ACx_INT.Speed = "38400"
         End Select
-        Dim set_flg As Byte
         ACx_INT.ACxCom.BaudRate = ACx_INT.Speed
 
         'Parity
