@@ -760,14 +760,14 @@ Partial Public Class MainDisp
 
             Else
                 TabControl3.Visible = True
-                _tabPageManager.ChangeTabPageVisible(0, True)
-                _tabPageManager.ChangeTabPageVisible(1, True)
-                _tabPageManager.ChangeTabPageVisible(2, True)
-                _tabPageManager.ChangeTabPageVisible(3, True)
-                _tabPageManager.ChangeTabPageVisible(4, True)
-                _tabPageManager.ChangeTabPageVisible(5, True)
-                _tabPageManager.ChangeTabPageVisible(6, True)
-                _tabPageManager.ChangeTabPageVisible(7, True)
+                _tabPageManager.ChangeTabPageVisible(TabPageINDEX.YOKOKUMENU, True)
+                _tabPageManager.ChangeTabPageVisible(TabPageINDEX.SETTEIMENU1, True)
+                _tabPageManager.ChangeTabPageVisible(TabPageINDEX.SETTEIMENU2, True)
+                _tabPageManager.ChangeTabPageVisible(TabPageINDEX.RENDO, True)
+                _tabPageManager.ChangeTabPageVisible(TabPageINDEX.ALARMMENU, True)
+                _tabPageManager.ChangeTabPageVisible(TabPageINDEX.ALARMHISTORY, True)
+                _tabPageManager.ChangeTabPageVisible(TabPageINDEX.DATAMENU1, True)
+                _tabPageManager.ChangeTabPageVisible(TabPageINDEX.DATAMENU2, True)
             End If
             If ACx_INT.onlineflg = False Then System.Windows.Forms.Application.DoEvents() Else ACx_INT.ACxCom.EventsCheck = True '他のイベント処理を行う
             ItemDisplay1() '項目表示１
@@ -799,14 +799,14 @@ Partial Public Class MainDisp
 
                 Else
                     TabControl3.Visible = True
-                    _tabPageManager.ChangeTabPageVisible(0, True)
-                    _tabPageManager.ChangeTabPageVisible(1, True)
-                    _tabPageManager.ChangeTabPageVisible(2, True)
-                    _tabPageManager.ChangeTabPageVisible(3, True)
-                    _tabPageManager.ChangeTabPageVisible(4, True)
-                    _tabPageManager.ChangeTabPageVisible(5, True)
-                    _tabPageManager.ChangeTabPageVisible(6, True)
-                    _tabPageManager.ChangeTabPageVisible(7, True)
+                    _tabPageManager.ChangeTabPageVisible(TabPageINDEX.YOKOKUMENU, True)
+                    _tabPageManager.ChangeTabPageVisible(TabPageINDEX.SETTEIMENU1, True)
+                    _tabPageManager.ChangeTabPageVisible(TabPageINDEX.SETTEIMENU2, True)
+                    _tabPageManager.ChangeTabPageVisible(TabPageINDEX.RENDO, True)
+                    _tabPageManager.ChangeTabPageVisible(TabPageINDEX.ALARMMENU, True)
+                    _tabPageManager.ChangeTabPageVisible(TabPageINDEX.ALARMHISTORY, True)
+                    _tabPageManager.ChangeTabPageVisible(TabPageINDEX.DATAMENU1, True)
+                    _tabPageManager.ChangeTabPageVisible(TabPageINDEX.DATAMENU2, True)
                 End If
                 If ACx_INT.onlineflg = False Then System.Windows.Forms.Application.DoEvents() Else ACx_INT.ACxCom.EventsCheck = True '他のイベント処理を行う
                 ItemDisplay1() '項目表示１
@@ -844,14 +844,14 @@ Partial Public Class MainDisp
 
                     Else
                         TabControl3.Visible = True
-                        _tabPageManager.ChangeTabPageVisible(0, True)
-                        _tabPageManager.ChangeTabPageVisible(1, True)
-                        _tabPageManager.ChangeTabPageVisible(2, True)
-                        _tabPageManager.ChangeTabPageVisible(3, True)
-                        _tabPageManager.ChangeTabPageVisible(4, True)
-                        _tabPageManager.ChangeTabPageVisible(5, True)
-                        _tabPageManager.ChangeTabPageVisible(6, True)
-                        _tabPageManager.ChangeTabPageVisible(7, True)
+                        _tabPageManager.ChangeTabPageVisible(TabPageINDEX.YOKOKUMENU, True)
+                        _tabPageManager.ChangeTabPageVisible(TabPageINDEX.SETTEIMENU1, True)
+                        _tabPageManager.ChangeTabPageVisible(TabPageINDEX.SETTEIMENU2, True)
+                        _tabPageManager.ChangeTabPageVisible(TabPageINDEX.RENDO, True)
+                        _tabPageManager.ChangeTabPageVisible(TabPageINDEX.ALARMMENU, True)
+                        _tabPageManager.ChangeTabPageVisible(TabPageINDEX.ALARMHISTORY, True)
+                        _tabPageManager.ChangeTabPageVisible(TabPageINDEX.DATAMENU1, True)
+                        _tabPageManager.ChangeTabPageVisible(TabPageINDEX.DATAMENU2, True)
                     End If
                     If ACx_INT.onlineflg = False Then System.Windows.Forms.Application.DoEvents() Else ACx_INT.ACxCom.EventsCheck = True '他のイベント処理を行う
                     ItemDisplay1() '項目表示１

@@ -96,7 +96,7 @@ Public Class ManualSetting
             ' When online, the new value is handed over through CommState. When offline, the main
             ' display is refreshed directly.
             If ACx_INT.onlineflg = True Then
-                ACx_INT.CommState = 8
+                ACx_INT.CommState = CommSubState.Sending
 
             Else
                 MainDisp.SelectDispItem()
@@ -275,7 +275,7 @@ Public Class ManualSetting
                 ACx_INT.setdata(ACx_INT.SetNo) = Val(Int_Data)
 
                 If ACx_INT.onlineflg = True Then
-                    ACx_INT.CommState = 8
+                    ACx_INT.CommState = CommSubState.Sending
 
                 Else
                     MainDisp.SelectDispItem()

@@ -138,10 +138,10 @@ Public Class SettingDisp
             ' prevent that only when High_lim and Low_lim lie within that range.
             setdata(SetNo) = CShort(Val(StrVal))
 
-            ' Online, only the stored value changes, and CommState 8 marks it for sending. The
+            ' Online, only the stored value changes, and CommSubState.Sending marks it to be sent. The
             ' dependent limit updates below run only offline.
             If onlineflg = True Then
-                CommState = 8
+                CommState = CommSubState.Sending
             Else
                 datachengeflg2 = True
                 If SetNo = 22 Then  'サクション制御下限
@@ -608,7 +608,7 @@ Public Class SettingDisp
                 setdata(SetNo) = CShort(Val(StrVal))
 
                 If onlineflg = True Then
-                    CommState = 8
+                    CommState = CommSubState.Sending
                 Else
                     datachengeflg2 = True
 

@@ -85,7 +85,7 @@ Public Class SettingTime
 
         ' Online, the value is sent to the device; offline, MainDisp.SelectDispItem runs instead.
         If ACx_INT.onlineflg = True Then
-            ACx_INT.CommState = 8
+            ACx_INT.CommState = CommSubState.Sending
         Else
             MainDisp.SelectDispItem()
         End If
