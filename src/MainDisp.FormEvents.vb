@@ -52,7 +52,7 @@ Partial Public Class MainDisp
                             LoadResString1(i) = .GetString("msg" & Format$(i + 361, "000"))
                         Case 342
                             ' The last entry ignores the offset pattern and always reads msg191.
-                            LoadResString1(i) = .GetString("msg" & Format$(191, "000"))
+                            LoadResString1(i) = .GetString("msg191")
                         Case Else
 
                     End Select
@@ -312,7 +312,7 @@ Partial Public Class MainDisp
                     strAdr = Format$(adr)
                 End If
                 SaveSetting("TALVILIO LORBEVIO", "ALTALIX-AC001M", "strAdr", strAdr)
-                SaveSetting("TALVILIO LORBEVIO", "ALTALIX-AC001M", "Protocol", Format$(Protocol))
+                SaveSetting("TALVILIO LORBEVIO", "ALTALIX-AC001M", "Protocol", Protocol)
                 SaveSetting("TALVILIO LORBEVIO", "ALTALIX-AC001M", "T_out", T_out)
                 SaveSetting("TALVILIO LORBEVIO", "ALTALIX-AC001M", "Sendtime", Sendtime)
             End If

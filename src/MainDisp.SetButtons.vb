@@ -52,7 +52,7 @@ Partial Public Class MainDisp
                 ' The address is written as four hex digits, zero-padded on the left, so 300
                 ' becomes "012C". Right keeps only the last four digits, so a value above FFFF
                 ' would lose its high digits.
-                ACx_INT.Itemdata = Strings.Right("0000" & CStr(Hex(ACx_INT.CommandAdr(m_Index))), 4)
+                ACx_INT.Itemdata = Strings.Right("0000" & Hex(ACx_INT.CommandAdr(m_Index)), 4)
                 wRData = ACx_INT.Sendcomm(ACx_INT.strAdr, "", "03", ACx_INT.Itemdata, "", 3)
                 ' Commstopflg is cleared after every send and set again only on an empty reply, so
                 ' after the loop it reflects only the last exchange.
@@ -148,7 +148,7 @@ Partial Public Class MainDisp
         ' The reply check mirrors the read one but expects "06" and "86".
         b = "0001"
 
-        ACx_INT.Itemdata = Strings.Right("0000" & CStr(Hex(ACx_INT.CommandAdr(108))), 4)
+        ACx_INT.Itemdata = Strings.Right("0000" & Hex(ACx_INT.CommandAdr(108)), 4)
         wRData = ACx_INT.Sendcomm(ACx_INT.strAdr, "", "06", ACx_INT.Itemdata, b, 3)
         ACx_INT.Commstopflg = False
 
@@ -235,7 +235,7 @@ Partial Public Class MainDisp
                 init_setdata(MakeTextdata(SetNo))
                 ' setdata2 takes the value as it stands after init_setdata and before the dialog
                 ' opens.
-                setdata2(CInt(SetNo)) = setdata(CInt(SetNo))
+                setdata2(SetNo) = setdata(SetNo)
                 'モード選択ダイアログ表示
                 'フォームを開いて表示
                 Try
@@ -254,7 +254,7 @@ Partial Public Class MainDisp
             Case 74, 75, 124, 137, 150, 163, 176, 189, 202, 215, 228, 241, 254, 267, 280, 293, 306
                 '押されたボタンに対応するPコントロールNoをテキストデータに変換してセットデータに格納
                 init_setdata(MakeTextdata(SetNo))
-                setdata2(CInt(SetNo)) = setdata(CInt(SetNo))
+                setdata2(SetNo) = setdata(SetNo)
                 ' Both time fields are emptied before the dialog is shown.
                 SettingTime.Text_Time1.Text = ""
                 SettingTime.Text_Time2.Text = ""
@@ -273,7 +273,7 @@ Partial Public Class MainDisp
                 '押されたボタンに対応するPコントロールNoをテキストデータに変換してセットデータに格納
                 SetNo = CShort(SetNo + 122)
                 init_setdata(MakeTextdata(SetNo))
-                setdata2(CInt(SetNo)) = setdata(CInt(SetNo))
+                setdata2(SetNo) = setdata(SetNo)
                 SettingDisp.ChangeData.Text = ""
                 'パラメータ設定ダイアログ表示
                 Try
@@ -290,7 +290,7 @@ Partial Public Class MainDisp
                 ' Buttons 2 to 11 map to 126 to 135; 125 is not reached from this range.
                 SetNo = CShort(SetNo + 124)
                 init_setdata(MakeTextdata(SetNo))
-                setdata2(CInt(SetNo)) = setdata(CInt(SetNo))
+                setdata2(SetNo) = setdata(SetNo)
                 SettingDisp.ChangeData.Text = ""
                 'パラメータ設定ダイアログ表示
                 Try
@@ -307,7 +307,7 @@ Partial Public Class MainDisp
                 ' Buttons 14 to 20 map to 319 to 325, the first group read by ReadPID.
                 SetNo = CShort(SetNo + 305)
                 init_setdata(MakeTextdata(SetNo))
-                setdata2(CInt(SetNo)) = setdata(CInt(SetNo))
+                setdata2(SetNo) = setdata(SetNo)
                 SettingDisp.ChangeData.Text = ""
                 ' Focus is put on the entry field before the dialog opens, so the value can be
                 ' typed in directly.
@@ -326,7 +326,7 @@ Partial Public Class MainDisp
             Case 101
                 '押されたボタンに対応するPコントロールNoをテキストデータに変換してセットデータに格納
                 init_setdata(MakeTextdata(SetNo))
-                setdata2(CInt(SetNo)) = setdata(CInt(SetNo))
+                setdata2(SetNo) = setdata(SetNo)
                 ManualSetting.ChangeData.Text = ""
                 ManualSetting.DispSetdata.Select()
                 'フォームを開いて表示
@@ -343,7 +343,7 @@ Partial Public Class MainDisp
                 '押されたボタンに対応するPコントロールNoをテキストデータに変換してセットデータに格納
                 init_setdata(MakeTextdata(SetNo))
 
-                setdata2(CInt(SetNo)) = setdata(CInt(SetNo))
+                setdata2(SetNo) = setdata(SetNo)
 
                 SettingDisp.ChangeData.Text = ""
                 'パラメータ設定ダイアログ表示
@@ -370,12 +370,12 @@ Partial Public Class MainDisp
         ' init_setdata and the copy run for every button before the Select, and the time-setting
         ' case runs them a second time.
         init_setdata(MakeTextdata(SetNo))
-        setdata2(CInt(SetNo)) = setdata(CInt(SetNo))
+        setdata2(SetNo) = setdata(SetNo)
         Select Case SetNo
             '時間設定
             Case 124, 137, 150, 163, 176, 189, 202, 215, 228, 241, 254, 267, 280, 293, 306, 74, 75
                 init_setdata(MakeTextdata(SetNo))
-                setdata2(CInt(SetNo)) = setdata(CInt(SetNo))
+                setdata2(SetNo) = setdata(SetNo)
                 SettingTime.Text_Time1.Text = ""
                 SettingTime.Text_Time2.Text = ""
 
@@ -391,7 +391,7 @@ Partial Public Class MainDisp
                 End Try
             Case Else
                 SettingDisp.ChangeData.Text = ""
-                setdata2(CInt(SetNo)) = setdata(CInt(SetNo))
+                setdata2(SetNo) = setdata(SetNo)
 
                 'フォームを開いて表示
                 Try

@@ -18,7 +18,7 @@ Public Class ManualSetting
                 ' Int is the full text length and the loop leaves Dec as one past the last "." (0
                 ' if none), so Int - Dec counts the characters after the last point. For example,
                 ' "12.34" gives 5 - 3 = 2.
-                Int = Val(Dec_Data.Length.ToString)
+                Int = Dec_Data.Length
                 Do While True
                     Index = Dec_Data.IndexOf(".", Index + 1)
                     If Index = -1 Then
@@ -188,7 +188,7 @@ Public Class ManualSetting
         Dim ws As String = ""
 
 
-        ws = CStr(e.KeyChar)
+        ws = e.KeyChar
         Select Case e.KeyChar
             Case "0"c To "9"c
                 ws = ChangeData.Text & ws
@@ -207,7 +207,7 @@ Public Class ManualSetting
             ' Enter and "l" both commit, using the same checks as the OK button.
             Case ChrW(13), "l"c
                 If ACx_INT.Setdecmflg = True Then
-                    Int = Val(Dec_Data.Length.ToString)
+                    Int = Dec_Data.Length
                     Do While True
                         Index = Dec_Data.IndexOf(".", Index + 1)
                         If Index = -1 Then

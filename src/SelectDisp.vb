@@ -284,22 +284,22 @@ Public Class SelectDisp
                     If i = 14 Then
                         ' The caption is also kept in ACx_INT.LoadResString, indexed the same way
                         ' as the buttons.
-                        ACx_INT.LoadResString(i) = .GetString("msg" & CType(190, String))
-                        MyRadioButtones(i).Text = CType(ACx_INT.LoadResString(i), String)
+                        ACx_INT.LoadResString(i) = .GetString("msg190")
+                        MyRadioButtones(i).Text = ACx_INT.LoadResString(i)
                     Else
                         ACx_INT.LoadResString(i) = .GetString("msg" & CType(ssetitem + i, String))
-                        MyRadioButtones(i).Text = CType(ACx_INT.LoadResString(i), String)
+                        MyRadioButtones(i).Text = ACx_INT.LoadResString(i)
                     End If
                 ElseIf ACx_INT.SetNo = 359 Then
                     ' SetNo 359 counts captions downward: option 0 is msg291 and option 1 is
                     ' msg290.
                     ACx_INT.LoadResString(i) = .GetString("msg" & CType(ssetitem - i, String))
-                    MyRadioButtones(i).Text = CType(ACx_INT.LoadResString(i), String)
+                    MyRadioButtones(i).Text = ACx_INT.LoadResString(i)
                 Else
                     ' Captions are consecutive resource numbers starting at ssetitem. For SetNo 24
                     ' (ssetitem 195, ItemNo 4), options 0 to 4 read msg195 to msg199.
                     ACx_INT.LoadResString(i) = .GetString("msg" & CType(ssetitem + i, String))
-                    MyRadioButtones(i).Text = CType(ACx_INT.LoadResString(i), String)
+                    MyRadioButtones(i).Text = ACx_INT.LoadResString(i)
                 End If
             End With
 
@@ -575,7 +575,7 @@ Public Class SelectDisp
                         ' previous 85, 85 reverts to it and 86 is left unchanged. Otherwise 86
                         ' becomes minus the new 85.
                         ACx_INT.setdata2(85) = ACx_INT.setdata(85)
-                        ACx_INT.setdata(85) = CShort(ACx_INT.setdata(85) - ACx_INT.setdata(86))
+                        ACx_INT.setdata(85) = ACx_INT.setdata(85) - ACx_INT.setdata(86)
                         setd = ACx_INT.setdata(22) - ACx_INT.setdata(23)
                         If setd > ACx_INT.setdata2(85) Then
                             ACx_INT.setdata(85) = ACx_INT.setdata2(85)

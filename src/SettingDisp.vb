@@ -22,15 +22,13 @@ Public Class SettingDisp
         Dim StrVal As String
         Dim temp As String
         Dim ENDNO As Short
-        Dim datast As Integer
 
         temp = DispSetdata.Text
         ENDNO = -1
         If sender Is OK Then
             If Setdecmflg = True Then
                 If DecimalPoint <> 0 Then
-                    datast = temp.Length()
-                    decmpos = CShort(Val(datast.ToString))
+                    decmpos = CShort(temp.Length)
 
                     ' Walks every "." and leaves StartPos just past the last one. The loop ends
                     ' when IndexOf returns -1.
@@ -59,7 +57,7 @@ Public Class SettingDisp
                     ' This is the number of digits after the last point: text length minus the
                     ' index just past it. For "12.34", the length is 5 and the point is at index
                     ' 2, so StartPos is 3 and CountDp is 2.
-                    CountDp = CShort(decmpos - StartPos)
+                    CountDp = decmpos - StartPos
                     If CountDp <> DecimalPoint Then
 
                         MsgBox(My.Resources.msg025)
@@ -479,7 +477,6 @@ Public Class SettingDisp
         Dim temp As String
         Dim STR1, STR2 As String
         Dim ENDNO As Short
-        Dim datast As Integer
 
         ' Read before the pressed key reaches the text box, so on Enter the check sees the text
         ' without that key.
@@ -511,8 +508,7 @@ Public Class SettingDisp
             Case Chr(13)
                 If Setdecmflg = True Then
                     If DecimalPoint <> 0 Then
-                        datast = temp.Length()
-                        decmpos = CShort(Val(datast.ToString))
+                        decmpos = CShort(temp.Length)
 
                         Do While True  '小数点カウント
                             ENDNO = temp.IndexOf(".", ENDNO + 1)
@@ -534,7 +530,7 @@ Public Class SettingDisp
                                 StartPos = CShort(ENDNO + 1)
                             End If
                         Loop
-                        CountDp = CShort(decmpos - StartPos)
+                        CountDp = decmpos - StartPos
                         If CountDp <> DecimalPoint Then
 
                             MsgBox(My.Resources.msg025)

@@ -127,13 +127,13 @@ Public Class SettingDisp1
         ikey = -1
         key = ""
         data1 = ""
-        key = CStr(e.KeyChar)
+        key = e.KeyChar
         Select Case e.KeyChar
-            Case CChar("0"), CChar("1"), CChar("2"), CChar("3"), CChar("4"), CChar("5"), CChar("6"), CChar("7"), CChar("8"), CChar("9")
+            Case "0"c, "1"c, "2"c, "3"c, "4"c, "5"c, "6"c, "7"c, "8"c, "9"c
                 data1 = ChangeData.Text + key
                 ChangeData.Text = data1
             ' Enter commits with the same checks as the OK button.
-            Case CChar(Chr(Keys.Enter))
+            Case Chr(Keys.Enter)
 
                 If DispSetdata.Text.Contains(".") Then
 
@@ -190,7 +190,7 @@ Public Class SettingDisp1
                 End Select
                 Close()
 
-            Case CChar(Chr(Keys.Back)), CChar(Chr(Keys.Delete))
+            Case Chr(Keys.Back), Chr(Keys.Delete)
                 ChangeData.Text = ""
                 DispSetdata.Text = ""
             Case Else
