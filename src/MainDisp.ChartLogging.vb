@@ -7,24 +7,15 @@ Partial Public Class MainDisp
         Dim MV1pen As System.Drawing.Pen
         Dim MV2pen As System.Drawing.Pen
         Dim ChartGRAF As System.Drawing.Graphics
-        Dim CH_Y As Integer
-        Dim PVbrush As System.Drawing.SolidBrush
-        Dim SVbrush As System.Drawing.SolidBrush
-        Dim MV1brush As System.Drawing.SolidBrush
-        Dim MV2brush As System.Drawing.SolidBrush
         Dim val3 As Integer
         Dim FileNo As Integer
 
         ' Pens take the colours of the four colour buttons on every call, so a colour change shows
         ' on the next segment drawn.
         ChartGRAF = PictureBox1.CreateGraphics
-        PVbrush = New System.Drawing.SolidBrush(Cmd_Color1.BackColor)
         PVpen = New System.Drawing.Pen(Cmd_Color1.BackColor)
-        SVbrush = New System.Drawing.SolidBrush(Cmd_Color2.BackColor)
         SVpen = New System.Drawing.Pen(Cmd_Color2.BackColor)
-        MV1brush = New System.Drawing.SolidBrush(Cmd_Color3.BackColor)
         MV1pen = New System.Drawing.Pen(Cmd_Color3.BackColor)
-        MV2brush = New System.Drawing.SolidBrush(Cmd_Color4.BackColor)
         MV2pen = New System.Drawing.Pen(Cmd_Color4.BackColor)
 
         ' Any runtime error in the rest of this routine jumps to pass.
@@ -35,7 +26,6 @@ Partial Public Class MainDisp
             If LogStartflg = False Then
                 'Logging INIT
                 ChartGRAF.Clear(Color.White)
-                CH_Y = Val(Chart_Y) 'Chart の Y軸の分割数
 
                 '---------------- ChartY軸の点線表示（START）-----------------------------
                 For val3 = 250 / Val(Chart_Y) To Int((250 / Val(Chart_Y)) * (Val(Chart_Y) - 1)) Step Int(250 / Val(Chart_Y))
@@ -653,16 +643,12 @@ Partial Public Class MainDisp
             End If
         End If 'End If ChartStartflg = True
 release:
-        ' The graphics object, pens and brushes made at the top hold GDI handles, and the chart
+        ' The graphics object and pens made at the top hold GDI handles, and the chart
         ' timer calls this routine on every tick, so every way out of it passes here.
         ChartGRAF.Dispose()
-        PVbrush.Dispose()
         PVpen.Dispose()
-        SVbrush.Dispose()
         SVpen.Dispose()
-        MV1brush.Dispose()
         MV1pen.Dispose()
-        MV2brush.Dispose()
         MV2pen.Dispose()
         Exit Sub
 pass:

@@ -4,15 +4,7 @@ Partial Public Class MainDisp
 #Region "ｸﾞﾗﾌ表示"
     Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
 
-        Dim g As Graphics = PictureBox1.CreateGraphics
-
         Dim S As Integer
-
-        Dim myBrush As New SolidBrush(Cmd_Color1.BackColor)
-        Dim myBrush1 As New SolidBrush(Cmd_Color2.BackColor)
-        Dim myBrush2 As New SolidBrush(Cmd_Color3.BackColor)
-        Dim myBrush3 As New SolidBrush(Cmd_Color4.BackColor)
-
 
         Dim pen As New Pen(Cmd_Color1.BackColor)
         Dim pen1 As New Pen(Cmd_Color2.BackColor)
@@ -23,7 +15,6 @@ Partial Public Class MainDisp
         e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
 
         ''''縦線の描画
-        S = Val(ACx_INT.Chart_Y)
         ' Horizontal grid lines sit at multiples of 250/Chart_Y measured up from the bottom,
         ' leaving out the top and bottom edges. Chart_Y 5 gives 50, 100, 150 and 200. Chart_Y 1
         ' gives no lines, because the loop runs from 250 down to 0 with a positive step. sU rounds
@@ -31,11 +22,9 @@ Partial Public Class MainDisp
         ' is infinite and the conversion to Integer throws OverflowException.
         Dim sU As Integer = 250 / Val(ACx_INT.Chart_Y)
         Dim su1 As Integer = Int(250 / Val(ACx_INT.Chart_Y) * (Val(ACx_INT.Chart_Y) - 1))
-        Dim a As Integer
         Dim DIV_Y As Integer = Int(250 / Val(ACx_INT.Chart_Y))
-        a = su1
 
-        For S = sU To a Step DIV_Y
+        For S = sU To su1 Step DIV_Y
             e.Graphics.DrawLine(System.Drawing.Pens.Silver, 0, PictureBox1.Size.Height - S, 700, PictureBox1.Size.Height - S)
         Next
 
@@ -328,12 +317,7 @@ Partial Public Class MainDisp
             Next
         End If
 
-        ' The graphics object, brushes and pens made above hold GDI handles; a paint runs often.
-        g.Dispose()
-        myBrush.Dispose()
-        myBrush1.Dispose()
-        myBrush2.Dispose()
-        myBrush3.Dispose()
+        ' The pens made above hold GDI handles; a paint runs often.
         pen.Dispose()
         pen1.Dispose()
         pen2.Dispose()

@@ -362,7 +362,6 @@ Partial Public Class MainDisp
 
     Public Sub ScaleSet()
         Dim i As Short
-        Dim ax As Short
         Dim ay As Short
         Dim dotX As Short
         Dim dotY As Short
@@ -391,7 +390,6 @@ Partial Public Class MainDisp
         ' label shows 0.
         Scaldot_X = CSng(700 / PictureBox1.MaximumSize.Width)
 
-        ax = CShort(Val(Chart_Y))
         ' Grid rows split a fixed 250-pixel height into Chart_Y bands, counted upward from the
         ' bottom edge. For Chart_Y = 4 the first line is at CInt(62.5) = 62 (CInt rounds halves to
         ' even), the last at Int(187.5) = 187, and the step is 62. That draws lines at 62, 124 and

@@ -382,8 +382,6 @@ Partial Public Class MainDisp
 
     Private Sub Menu_Help2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Help2.Click
 
-        Dim ctrl As New Control
-        ctrl = Nothing
         Dim c As System.Globalization.CultureInfo = System.Threading.Thread.CurrentThread.CurrentUICulture
         Dim LanguageFlg As String
         ' The first two letters of the UI culture name pick the help file. For example, "ja-JP"
@@ -396,7 +394,6 @@ Partial Public Class MainDisp
             ACx_INT.HelpPath = My.Application.Info.DirectoryPath & "\ALTALIX-AC001M_E.chm"
         End If
 
-        c = Nothing
         HelpProvider1.HelpNamespace = ACx_INT.HelpPath      'ヘルプファイル名
         Help.ShowHelp(New Control, ACx_INT.HelpPath)        'ヘルプファイル表示
     End Sub

@@ -20,7 +20,6 @@ Partial Public Class MainDisp
     Sub ReadPID()
 
         Dim wData, tData2 As Short
-        Dim b As String
         Dim m_Index, m_Length, i As Short
         Dim commCheck As String
         Dim wRData, wRData2 As String
@@ -146,10 +145,8 @@ Partial Public Class MainDisp
 
         ' After the reads, "0001" is written with function "06" to the address at CommandAdr(108).
         ' The reply check mirrors the read one but expects "06" and "86".
-        b = "0001"
-
         ACx_INT.Itemdata = Strings.Right("0000" & Hex(ACx_INT.CommandAdr(108)), 4)
-        wRData = ACx_INT.Sendcomm(ACx_INT.strAdr, "", "06", ACx_INT.Itemdata, b, 3)
+        wRData = ACx_INT.Sendcomm(ACx_INT.strAdr, "", "06", ACx_INT.Itemdata, "0001", 3)
         ACx_INT.Commstopflg = False
 
         If ACx_INT.Protocol = "0" Then

@@ -9,7 +9,6 @@ Public Class ManualSetting
         'OKボタン
         Dim Int_Data As String
         Dim Dec_Data As String = DispSetdata.Text
-        Dim Result As String
         Dim Int, Dec As Short
         Dim Index As Short
         Index = -1
@@ -43,7 +42,7 @@ Public Class ManualSetting
                 End If
             Else
                 If DispSetdata.Text.Contains(".") = True Then
-                    Result = MsgBox(My.Resources.msg025)
+                    MsgBox(My.Resources.msg025)
                     Beep()
                     ChangeData.Text = ""
                     DispSetdata.Text = ""
@@ -58,7 +57,7 @@ Public Class ManualSetting
             ' This path can be reached with "" or a lone "." that left nothing after removing the
             ' point. Unlike the other rejections, the typed text is kept.
             If Int_Data = "" Then
-                Result = MsgBox(My.Resources.msg025)
+                MsgBox(My.Resources.msg025)
                 Beep()
                 DispSetdata.Focus()
                 ACx_INT.DP = False
@@ -125,8 +124,6 @@ Public Class ManualSetting
         End If
         ' A minus is accepted only into an empty buffer, so it can only lead the number.
         If (ChangeData.Text = "") Then
-            Dim S As String
-            S = ChangeData.Text
             ChangeData.Text = "-"
             DispSetdata.Text = ChangeData.Text
             ACx_INT.Mainasu = True
@@ -158,8 +155,7 @@ Public Class ManualSetting
            , Button6.Click, Button4.Click, Button2.Click, Button1.Click, Button3.Click, Button10.Click
         'ナンバーボタン
 
-        Dim S, N As String
-        S = ChangeData.Text
+        Dim N As String
         ' The length is checked before appending, so the text can reach 7 characters, counting any
         ' "-" or ".".
         Const Const_seir As Short = 6 '許可する桁数設定
@@ -180,12 +176,10 @@ Public Class ManualSetting
         Dim Int_Data As String
         ' The text is read before this key is applied, so Enter validates exactly what is shown.
         Dim Dec_Data As String = DispSetdata.Text
-        Dim Result As String
         Dim Int, Dec As Short
         Dim Index As Short
         Index = -1
-        Dim S As String = ""
-        Dim ws As String = ""
+        Dim ws As String
 
 
         ws = e.KeyChar
@@ -228,7 +222,7 @@ Public Class ManualSetting
                     End If
                 Else
                     If DispSetdata.Text.Contains(".") = True Then
-                        Result = MsgBox(My.Resources.msg025)
+                        MsgBox(My.Resources.msg025)
                         Beep()
                         ChangeData.Text = ""
                         DispSetdata.Text = ""
@@ -241,7 +235,7 @@ Public Class ManualSetting
                     End If
                 End If
                 If Int_Data = "" Then
-                    Result = MsgBox(My.Resources.msg025)
+                    MsgBox(My.Resources.msg025)
                     Beep()
                     DispSetdata.Focus()
                     ACx_INT.DP = False

@@ -15,7 +15,6 @@ Public Class SettingDisp
     ''' and closes.
     ''' </summary>
     Private Sub MyBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click, Cancel.Click
-        Dim Msg As String
         Dim decmpos As Short
         Dim StartPos As Short
         Dim CountDp As Short
@@ -38,7 +37,7 @@ Public Class SettingDisp
                             ' When decimals are required, an entry without a point is rejected, so
                             ' "12" is refused where two decimals are expected.
                             If DispSetdata.Text.Contains(".") = False Then
-                                Msg = MsgBox(My.Resources.msg025)
+                                MsgBox(My.Resources.msg025)
                                 Beep()
                                 ChangeData.Text = ""
                                 DispSetdata.Text = ""
@@ -76,7 +75,7 @@ Public Class SettingDisp
                     End If
                 Else
                     If DispSetdata.Text.Contains(".") = True Then
-                        Msg = MsgBox(My.Resources.msg025)
+                        MsgBox(My.Resources.msg025)
                         Beep()
                         ChangeData.Text = ""
                         DispSetdata.Text = ""
@@ -89,7 +88,7 @@ Public Class SettingDisp
                 End If
             Else
                 If DispSetdata.Text.Contains(".") = True Then
-                    Msg = MsgBox(My.Resources.msg025)
+                    MsgBox(My.Resources.msg025)
                     Beep()
                     ChangeData.Text = ""
                     DispSetdata.Text = ""
@@ -104,7 +103,7 @@ Public Class SettingDisp
             ' An empty entry is rejected, but unlike the other rejections the text is left in
             ' place.
             If StrVal = "" Then
-                Msg = MsgBox(My.Resources.msg025)
+                MsgBox(My.Resources.msg025)
                 Beep()
                 DispSetdata.Focus()
                 DP = 0
@@ -418,8 +417,6 @@ Public Class SettingDisp
         ' A sign is accepted only on an empty entry and only once, so "-" can only lead.
         If Mainasu = False Then
             If ChangeData.Text = "" Then '符号なし
-                Dim sline As String
-                sline = ChangeData.Text
                 ChangeData.Text = "-"
                 DispSetdata.Text = ChangeData.Text
                 Mainasu = True
@@ -446,10 +443,7 @@ Public Class SettingDisp
 
     End Sub
     Private Sub Number_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click    '0,1,2,3,4,5,6,7,8,9
-        Dim Ent As String '取れるインスタンス可文字列.
         Dim Btn As System.Windows.Forms.Button
-
-        Ent = ChangeData.Text
 
         ' Digits are appended only while the shown text has at most 6 characters, so an entry tops
         ' out at 7 characters including sign and point, as in "-12.345".
@@ -469,7 +463,6 @@ Public Class SettingDisp
 
     Private Sub DispSetdata_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DispSetdata.KeyPress
 
-        Dim Msg As String
         Dim decmpos As Short
         Dim StartPos As Short
         Dim CountDp As Short
@@ -482,8 +475,6 @@ Public Class SettingDisp
         ' without that key.
         temp = DispSetdata.Text
         ENDNO = -1
-        STR1 = ""
-        STR2 = ""
 
         STR1 = e.KeyChar
         Select Case e.KeyChar
@@ -514,7 +505,7 @@ Public Class SettingDisp
                             ENDNO = temp.IndexOf(".", ENDNO + 1)
                             If ENDNO = -1 Then
                                 If DispSetdata.Text.Contains(".") = False Then
-                                    Msg = MsgBox(My.Resources.msg025)
+                                    MsgBox(My.Resources.msg025)
                                     Beep()
                                     ChangeData.Text = ""
                                     DispSetdata.Text = ""
@@ -546,7 +537,7 @@ Public Class SettingDisp
                         End If
                     Else
                         If DispSetdata.Text.Contains(".") = True Then
-                            Msg = MsgBox(My.Resources.msg025)
+                            MsgBox(My.Resources.msg025)
                             Beep()
                             ChangeData.Text = ""
                             DispSetdata.Text = ""
@@ -559,7 +550,7 @@ Public Class SettingDisp
                     End If
                 Else
                     If DispSetdata.Text.Contains(".") = True Then
-                        Msg = MsgBox(My.Resources.msg025)
+                        MsgBox(My.Resources.msg025)
                         Beep()
                         ChangeData.Text = ""
                         DispSetdata.Text = ""
@@ -573,7 +564,7 @@ Public Class SettingDisp
 
 
                 If StrVal = "" Then
-                    Msg = MsgBox(My.Resources.msg025)
+                    MsgBox(My.Resources.msg025)
                     Beep()
                     DispSetdata.Focus()
                     DP = 0

@@ -17,16 +17,13 @@ Public Class SettingDisp1
     ''' Cancel skips every check and closes without writing anything back.
     ''' </summary>
     Private Sub MyBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click, Cancel.Click
-        Dim msg, Inputdata, Datalength As String
-        Dim ikey As Short
-        Inputdata = DispSetdata.Text
-        ikey = -1
+        Dim Datalength As String
 
         If sender Is Me.OK Then
             ' Only whole numbers are accepted, so any decimal point clears the entry.
             If DispSetdata.Text.Contains(".") Then
 
-                msg = MsgBox(My.Resources.msg025)
+                MsgBox(My.Resources.msg025)
                 Beep()
                 ChangeData.Text = ""
                 DispSetdata.Text = ""
@@ -40,7 +37,7 @@ Public Class SettingDisp1
             ' An empty entry warns but leaves the dialog open for more input.
             If Datalength = "" Then
 
-                msg = MsgBox(My.Resources.msg025)
+                MsgBox(My.Resources.msg025)
                 Beep()
                 DispSetdata.Focus()
 
@@ -102,8 +99,6 @@ Public Class SettingDisp1
         Dim btn As Button
         Dim tn As String
 
-        Dim GetData = ChangeData.Text
-
         ' A digit is added only while the shown text has at most 6 characters, so the entry never
         ' exceeds 7 characters, minus sign included.
         If Not Len(DispSetdata.Text) > 6 Then
@@ -121,12 +116,7 @@ Public Class SettingDisp1
 
     Private Sub DispSetdata_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DispSetdata.KeyPress
 
-        Dim msg, Inputdata, Datalength, key, data1 As String
-        Dim ikey As Short
-        Inputdata = DispSetdata.Text
-        ikey = -1
-        key = ""
-        data1 = ""
+        Dim Datalength, key, data1 As String
         key = e.KeyChar
         Select Case e.KeyChar
             Case "0"c, "1"c, "2"c, "3"c, "4"c, "5"c, "6"c, "7"c, "8"c, "9"c
@@ -137,7 +127,7 @@ Public Class SettingDisp1
 
                 If DispSetdata.Text.Contains(".") Then
 
-                    msg = MsgBox(My.Resources.msg025)
+                    MsgBox(My.Resources.msg025)
                     Beep()
                     ChangeData.Text = ""
                     DispSetdata.Text = ""
@@ -150,7 +140,7 @@ Public Class SettingDisp1
 
                 If Datalength = "" Then
 
-                    msg = MsgBox(My.Resources.msg025)
+                    MsgBox(My.Resources.msg025)
                     Beep()
                     DispSetdata.Focus()
 
@@ -205,7 +195,6 @@ Public Class SettingDisp1
     Private Sub Button11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         If Mainasu = False Then
             If ChangeData.Text = "" Then
-                Dim getdata = ChangeData.Text
                 ChangeData.Text = "-"
                 DispSetdata.Text = ChangeData.Text
             End If

@@ -33,12 +33,11 @@ Public Class SettingTime
 
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-        Dim Msg As String
         Dim settimeS1, settimeS2, settimeS As Short
 
         ' Both boxes empty is rejected; one empty box counts as zero.
         If Text_Time1.Text = "" And Text_Time2.Text = "" Then
-            Msg = MsgBox(My.Resources.msg025)
+            MsgBox(My.Resources.msg025)
             Beep()
             Text_Time1.Focus()
             Exit Sub
