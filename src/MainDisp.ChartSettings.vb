@@ -66,7 +66,7 @@ Partial Public Class MainDisp
                                     Cmd_Color2.Click, Cmd_Color3.Click, Cmd_Color4.Click
         Dim cD As New ColorDialog()
         Dim fNo1 As Integer
-        Dim pinob As Short
+        Dim ObjNo As Short
         Dim ObjName As String
 
 
@@ -74,9 +74,9 @@ Partial Public Class MainDisp
         ObjName = CType(sender, Button).Name
         ' The name "Cmd_ColorN" has its digit at character 10, so renaming a button changes which
         ' trace it edits. A name without a matching digit falls to Case Else and edits PV.
-        pinob = CShort(Val(Mid(ObjName, 10, 1)))
+        ObjNo = CShort(Val(Mid(ObjName, 10, 1)))
 
-        Select Case pinob
+        Select Case ObjNo
             Case 1
                 With cD
                     .AllowFullOpen = True
@@ -151,24 +151,24 @@ Partial Public Class MainDisp
 
     Private Sub Cmd_Start1_Click(sender As Object, e As EventArgs) Handles Cmd_Start1.Click, Cmd_Start2.Click
         Dim ObjName As String
-        Dim pinob As Short
-        Dim wwchk As Short
+        Dim ObjNo As Short
+        Dim Count As Short
         ObjName = CType(sender, Button).Name
         ' This is the digit at character 10 of "Cmd_Start1" or "Cmd_Start2". A 1 starts charting
         ' and any other value stops it.
-        pinob = CShort(Val(Mid(ObjName, 10, 1)))
+        ObjNo = CShort(Val(Mid(ObjName, 10, 1)))
 
         If onlineflg = True Then
-            If pinob = 1 Then
-                wwchk = Chart_sw_PV + Chart_sw_SV + Chart_sw_MV1
+            If ObjNo = 1 Then
+                Count = Chart_sw_PV + Chart_sw_SV + Chart_sw_MV1
                 ' MV2 counts toward the enabled traces only when bit 256 of MonOPUSE is set. With
                 ' that bit clear, MV2 alone cannot start the chart.
                 If (MonOPUSE And 256) = 256 Then
-                    wwchk = wwchk + Chart_sw_MV2
+                    Count = Count + Chart_sw_MV2
                 End If
                 ' This is the sum of the 0/1 trace switches. Zero means there is nothing to draw,
                 ' so charting does not start and msg116 is shown.
-                If Not wwchk = 0 Then
+                If Not Count = 0 Then
                     If Not ChartStartflg = True Then
                         ChartStartflg = True
                         LogStartflg = False
@@ -226,7 +226,7 @@ Partial Public Class MainDisp
             End If
         Else
             ' When offline, only the start button reports msg035, and stop does nothing.
-            If pinob = 1 Then
+            If ObjNo = 1 Then
                 MsgBox(My.Resources.msg035)
             End If
         End If
@@ -235,16 +235,16 @@ Partial Public Class MainDisp
     Private Sub Opt_01_Click(sender As Object, e As EventArgs) Handles Opt_01.Click, _
                                 Opt_02.Click, Opt_03.Click
         Dim ObjName As String
-        Dim pinob As Short
+        Dim ObjNo As Short
         Dim fNo1 As Integer
 
         Dotcount = 0
         ObjName = CType(sender, RadioButton).Name
         ' This is the digit at character 6 of "Opt_0N". Opt_01, Opt_02 and Opt_03 map to
         ' Chart_Xmode 0, 1 and 2.
-        pinob = CShort(Val(Mid(ObjName, 6, 1)))
+        ObjNo = CShort(Val(Mid(ObjName, 6, 1)))
 
-        Select Case pinob
+        Select Case ObjNo
             Case 1
                 If Opt_01.Checked = True Then
                     Chart_Xmode = 0
@@ -290,16 +290,16 @@ Partial Public Class MainDisp
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged, CheckBox2.CheckedChanged, _
                                             CheckBox3.CheckedChanged, CheckBox4.CheckedChanged
         Dim ObjName As String
-        Dim pinob As Short
+        Dim ObjNo As Short
         Dim fNo1 As Integer
 
         Dotcount = 0
         ObjName = CType(sender, CheckBox).Name
         ' The digit is at character 9 of "CheckBoxN". CheckedChanged also fires when Checked is
         ' set from code, so each such assignment rewrites ACDR.txt.
-        pinob = CShort(Val(Mid(ObjName, 9, 1)))
+        ObjNo = CShort(Val(Mid(ObjName, 9, 1)))
 
-        Select Case pinob
+        Select Case ObjNo
             Case 1
                 If CheckBox1.Checked = True Then
                     Chart_sw_PV = 1
@@ -363,7 +363,7 @@ Partial Public Class MainDisp
     Public Sub ScaleSet()
         Dim i As Short
         Dim ay As Short
-        Dim dotX As Short
+        Dim DIV_Y As Short
         Dim dotY As Short
         Dim plength As Integer
         Dim g As Graphics
@@ -398,9 +398,9 @@ Partial Public Class MainDisp
         ay = CShort(CInt(250 / Val(Chart_Y)))
         dotY = CShort(Int(250 / Val(Chart_Y) * (Val(Chart_Y) - 1)))
 
-        dotX = CShort(Int(250 / Val(Chart_Y)))
+        DIV_Y = CShort(Int(250 / Val(Chart_Y)))
 
-        For i = ay To dotY Step dotX
+        For i = ay To dotY Step DIV_Y
             g.DrawLine(Drawing.Pens.Silver, _
                         0, PictureBox1.Size.Height - i, 700, PictureBox1.Size.Height - i)
         Next i

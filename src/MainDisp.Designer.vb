@@ -343,9 +343,9 @@ Partial Public Class MainDisp
         For Each n As Integer In Enumerable.Range(1, 107).Concat({359})
             If n = 98 Then Continue For
             Dim p As Integer = Math.Min((n - 1) \ 20, 5)
-            Dim m As Integer = If(n < 40, n + 400, If(n < 49, n + 315, If(n < 98, n + 391, If(n = 359, 191, n + 392))))
+            Dim captionNo As Integer = If(n < 40, n + 400, If(n < 49, n + 315, If(n < 98, n + 391, If(n = 359, 191, n + 392))))
             Dim pct As Boolean = Array.IndexOf(New Integer() {18, 29, 30, 33, 34, 38, 101, 104, 105}, n) >= 0
-            PutRow(setPages(p), "Cmd_Set", "Lbl_", "Lbl_T", n, 6, 8 + 28 * rows(p), 220, m, If(pct, "%", ""))
+            PutRow(setPages(p), "Cmd_Set", "Lbl_", "Lbl_T", n, 6, 8 + 28 * rows(p), 220, captionNo, If(pct, "%", ""))
             rows(p) += 1
         Next
         ' TabControl4: blocks of eight items, 318-325 to 350-357.

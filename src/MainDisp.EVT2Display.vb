@@ -12,7 +12,7 @@ Partial Public Class MainDisp
     ''' in every branch, with its VisibleSet entry kept in step.
     ''' </summary>
     Public Sub EVT2Display()
-        Dim LoopCnt As Short
+        Dim LMod As Short
 
         'ゾーンOP使用
         'EVT2　ゾーン1(P128～P140)
@@ -185,12 +185,12 @@ Partial Public Class MainDisp
                 ACx_INT.VisibleSet(45) = True
                 Lbl_045.Visible = True
                 ' Holds the selected point-set mode that both tests below compare against.
-                LoopCnt = ACx_INT.setdata(45)
+                LMod = ACx_INT.setdata(45)
 
                 ' Modes 0 and 13 to 19 hide zones 1 and 3 but keep setting 45. Every other value
                 ' shows zone 1, including negatives and anything above 19. For example, mode 5
                 ' shows zone 1 only, mode 6 shows zones 1 and 3, and mode 15 shows neither.
-                If LoopCnt = 0 Or (LoopCnt >= 13 And LoopCnt <= 19) Then
+                If LMod = 0 Or (LMod >= 13 And LMod <= 19) Then
                     '緯度ゾーン使用
                     Cmd_Set052.Visible = False
                     Cmd_Set053.Visible = False

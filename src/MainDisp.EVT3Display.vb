@@ -18,7 +18,7 @@ Partial Public Class MainDisp
 		' be rerun whenever either one changes. A control added to the group has to go into all
 		' four blocks: the &H4000 hide block, the event type hide block, the show path and the
 		' final hide block.
-		Dim data As Short
+		Dim LMod As Short
 		'イベント(EVT3)
 		If (ACx_INT.MonOPUSE And &H4000) = &H4000 Then
 			' Bit &H4000 is tested before &H4 and overrides it. When both bits are set, the whole
@@ -191,11 +191,11 @@ Partial Public Class MainDisp
 			ACx_INT.VisibleSet(46) = True
 			Lbl_046.Visible = True
 
-			data = ACx_INT.setdata(46)
-			' The check is true when data is 0 or lies in 13 to 19 inclusive, and then only the
+			LMod = ACx_INT.setdata(46)
+			' The check is true when LMod is 0 or lies in 13 to 19 inclusive, and then only the
 			' event type entry 046 stays visible. Examples: 0, 13, 16 and 19 hide the rest; 12, 20
 			' and -1 fall through and show it.
-			If Not (data <> 0 AndAlso (data < 13 OrElse data > 19)) Then
+			If Not (LMod <> 0 AndAlso (LMod < 13 OrElse LMod > 19)) Then
 				Cmd_Set055.Visible = False
 				Cmd_Set056.Visible = False
 				Cmd_Set057.Visible = False

@@ -340,7 +340,7 @@ Partial Public Class MainDisp
     ''    Resize events prosedure
     ''    Handles Me.MouseMove
     ''----------------------------------------------------------------------
-    Private Sub MainDisp_Resize(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub MainDisp_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
 
     End Sub
 

@@ -133,14 +133,14 @@ Partial Public Class MainDisp
         End If
     End Sub
     Private Sub Menu_Upload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Upload.Click
-        Dim Dt2 As Integer                   'Data BUFFER
+        Dim ret As Integer                   'Data BUFFER
         If ACx_INT.onlineflg = False Then
             MsgBox(My.Resources.msg053)
             Beep()
             Exit Sub
         End If
-        Dt2 = MsgBox(My.Resources.msg060, MsgBoxStyle.Question + MsgBoxStyle.YesNo)
-        If Dt2 = MsgBoxResult.Yes Then           'IF YES EVENT PROC
+        ret = MsgBox(My.Resources.msg060, MsgBoxStyle.Question + MsgBoxStyle.YesNo)
+        If ret = MsgBoxResult.Yes Then           'IF YES EVENT PROC
             Beep()
             ' Upload needs an open link and a Yes answer. Timer_Main is stopped first and is not
             ' restarted here.
@@ -151,7 +151,7 @@ Partial Public Class MainDisp
         End If
     End Sub
     Private Sub Menu_Down_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Down.Click
-        Dim Dt9 As Integer                   'DATA VALUE BUFFER
+        Dim ret As Integer                   'DATA VALUE BUFFER
         Dim i As Integer                   'LOOP COUNTER
         'CHECKE ND COMMUNICATION
         If ACx_INT.stanbyflg = False Then
@@ -165,8 +165,8 @@ Partial Public Class MainDisp
             Beep()
             Exit Sub
         End If
-        Dt9 = MsgBox(My.Resources.msg073, MsgBoxStyle.Question + MsgBoxStyle.YesNo)
-        If Dt9 = MsgBoxResult.Yes Then           'IF YES EVENT PROC
+        ret = MsgBox(My.Resources.msg073, MsgBoxStyle.Question + MsgBoxStyle.YesNo)
+        If ret = MsgBoxResult.Yes Then           'IF YES EVENT PROC
             If ACx_INT.onlineflg = True Then
                 Beep()
                 If ACx_INT.DownLoad_flg = False Then
@@ -185,8 +185,8 @@ Partial Public Class MainDisp
             Else
                 ' Offline path: the port is opened here and the online state is set up before the
                 ' download state is entered.
-                Dt9 = MsgBox(My.Resources.msg074, MsgBoxStyle.Question + MsgBoxStyle.YesNo)
-                If Dt9 = MsgBoxResult.Yes Then           'IF YES EVENT PROC
+                ret = MsgBox(My.Resources.msg074, MsgBoxStyle.Question + MsgBoxStyle.YesNo)
+                If ret = MsgBoxResult.Yes Then           'IF YES EVENT PROC
                     Beep()
                     ' The online button and the Online and Set menus are disabled so the link
                     ' cannot be toggled while this download runs. Nothing in this method enables

@@ -14,7 +14,7 @@ Partial Public Class MainDisp
         Dim ReadCommand As String
         Dim nom As Short
         Dim CheckByte As Short
-        Dim SendStr As String = Nothing
+        Dim reply As String = Nothing
         Dim Ans_Byte As String
         Select Case ReadNo
             Case 0
@@ -102,20 +102,20 @@ Partial Public Class MainDisp
                 ReadCommand = Mid(CommandNo(nom), 5, 4)
         End Select
         ACxCom.EventsCheck = True                                     '通信中は一時他の処理を止める
-        SendStr = Sendcomm(strAdr, "", "03", ReadCommand, "", 3)
+        reply = Sendcomm(strAdr, "", "03", ReadCommand, "", 3)
         ' Cleared before checking the reply; set again below only when no reply arrived.
         Commstopflg = False                   ':通信の中断解除
         '------------------------------------------------
         If Protocol = "0" Then
             ' With protocol "0" only the first character counts: ACK (Chr 6) is success, NAK (Chr
             ' 21) is failure.
-            Ans_Byte = Mid(SendStr, 1, 1)
+            Ans_Byte = Mid(reply, 1, 1)
             If Ans_Byte = Chr(6) Then
                 StatusLabel2.Text = ""
                 StatusLabel2.BackColor = Color.White
                 StatusLabel1.BackColor = Color.Orange  '通信中=Orange
                 StatusLabel1.Text = "OK"
-                ReadDataSet(SendStr, nom)
+                ReadDataSet(reply, nom)
                 Dummy_flg = False
             ElseIf Ans_Byte = Chr(21) Then
                 StatusLabel2.Text = ""
@@ -146,7 +146,7 @@ Partial Public Class MainDisp
             Else
                 CheckByte = 3
             End If
-            Ans_Byte = Mid(SendStr, CheckByte, 2)          'ｺﾏﾝﾄﾞ-Reply番号
+            Ans_Byte = Mid(reply, CheckByte, 2)          'ｺﾏﾝﾄﾞ-Reply番号
 
             ' "03" is read as success and "83" as a failure reply; both clear the message in
             ' StatusLabel2.
@@ -155,7 +155,7 @@ Partial Public Class MainDisp
                 StatusLabel2.BackColor = Color.White
                 StatusLabel1.BackColor = Color.Orange  '通信中=Orange
                 StatusLabel1.Text = "OK"
-                ReadDataSet(SendStr, nom)
+                ReadDataSet(reply, nom)
                 Dummy_flg = False
             ElseIf Ans_Byte = "83" Then
                 StatusLabel2.Text = ""

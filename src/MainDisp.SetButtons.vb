@@ -19,8 +19,8 @@ Partial Public Class MainDisp
     '           
     Sub ReadPID()
 
-        Dim wData, tData2 As Short
-        Dim m_Index, m_Length, i As Short
+        Dim firstNo, lastNo As Short
+        Dim m_Index, CheckByte, i As Short
         Dim commCheck As String
         Dim wRData, wRData2 As String
 
@@ -31,23 +31,23 @@ Partial Public Class MainDisp
 
             Select Case i
                 Case 0
-                    wData = 319
-                    tData2 = 323
+                    firstNo = 319
+                    lastNo = 323
                 Case 1
-                    wData = 327
-                    tData2 = 331
+                    firstNo = 327
+                    lastNo = 331
                 Case 2
-                    wData = 335
-                    tData2 = 339
+                    firstNo = 335
+                    lastNo = 339
                 Case 3
-                    wData = 343
-                    tData2 = 347
+                    firstNo = 343
+                    lastNo = 347
                 Case Else
-                    wData = 351
-                    tData2 = 355
+                    firstNo = 351
+                    lastNo = 355
             End Select
 
-            For m_Index = wData To tData2
+            For m_Index = firstNo To lastNo
                 ' The address is written as four hex digits, zero-padded on the left, so 300
                 ' becomes "012C". Right keeps only the last four digits, so a value above FFFF
                 ' would lose its high digits.
@@ -98,12 +98,12 @@ Partial Public Class MainDisp
                 Else
 
                     If ACx_INT.Protocol = "1" Then
-                        m_Length = 4
+                        CheckByte = 4
                     Else
-                        m_Length = 3
+                        CheckByte = 3
                     End If
 
-                    wRData2 = Mid(wRData, m_Length, 2)
+                    wRData2 = Mid(wRData, CheckByte, 2)
 
                     ' "03" echoes the read function; "83" is the same code with the high bit set,
                     ' the exception form.
@@ -177,12 +177,12 @@ Partial Public Class MainDisp
         Else
 
             If ACx_INT.Protocol = "1" Then
-                m_Length = 4
+                CheckByte = 4
             Else
-                m_Length = 3
+                CheckByte = 3
             End If
 
-            commCheck = Mid(wRData, m_Length, 2)
+            commCheck = Mid(wRData, CheckByte, 2)
 
             If commCheck = "06" Then
                 '正常レスポンスの場合
@@ -424,7 +424,7 @@ Partial Public Class MainDisp
         '設定データのファイル書出
         '保存先の指定とフィルタの書き換えは、Showメソッドを呼び出す前に行う
         Dim Retvalue As Short
-        Dim dirptn As String
+        Dim flNo As Integer
         Dim i As Short
         With SaveFileDialog1
             Try
@@ -452,11 +452,10 @@ Partial Public Class MainDisp
                     End If
 
                     Buttonflg = False
-                    ' FreeFile gives the next free file number. It is kept in a String and
-                    ' converted back with CInt at each use, which Option Strict Off allows.
-                    dirptn = FreeFile()
+                    ' FreeFile gives the next free file number.
+                    flNo = FreeFile()
                     ' OpenMode.Output replaces any existing content of the file.
-                    FileOpen(CInt(dirptn), .FileName, OpenMode.Output)
+                    FileOpen(flNo, .FileName, OpenMode.Output)
                     If ACx_Version >= 3 Then
                         ' ACx_Version is read here, before the loop, and then reassigned at index
                         ' 120 inside the loop. So the range written on this save follows the
@@ -506,16 +505,16 @@ Partial Public Class MainDisp
                                     End If
                                 End If
                             End If
-                            WriteLine(CInt(dirptn), setdata(i))
+                            WriteLine(flNo, setdata(i))
                         Next
 
 
                         ' MonOPUSE and MonSETTYPE always follow the setdata values, in this order,
                         ' on both paths.
-                        WriteLine(CInt(dirptn), MonOPUSE)
-                        WriteLine(CInt(dirptn), MonSETTYPE)
+                        WriteLine(flNo, MonOPUSE)
+                        WriteLine(flNo, MonSETTYPE)
 
-                        FileClose(CInt(dirptn))
+                        FileClose(flNo)
                         Exit Sub
                     Else
                         ' This path writes 346 values, 12 to 357, and never 359. With the two
@@ -555,12 +554,12 @@ Partial Public Class MainDisp
                                     End If
                                 End If
                             End If
-                            WriteLine(CInt(dirptn), setdata(i))
+                            WriteLine(flNo, setdata(i))
                         Next
-                        WriteLine(CInt(dirptn), MonOPUSE)
-                        WriteLine(CInt(dirptn), MonSETTYPE)
+                        WriteLine(flNo, MonOPUSE)
+                        WriteLine(flNo, MonSETTYPE)
 
-                        FileClose(CInt(dirptn))
+                        FileClose(flNo)
                         Exit Sub
                     End If
                 End If

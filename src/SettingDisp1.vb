@@ -17,7 +17,7 @@ Public Class SettingDisp1
     ''' Cancel skips every check and closes without writing anything back.
     ''' </summary>
     Private Sub MyBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click, Cancel.Click
-        Dim Datalength As String
+        Dim Inputdata As String
 
         If sender Is Me.OK Then
             ' Only whole numbers are accepted, so any decimal point clears the entry.
@@ -32,10 +32,10 @@ Public Class SettingDisp1
                 Exit Sub
             End If
 
-            Datalength = DispSetdata.Text
+            Inputdata = DispSetdata.Text
 
             ' An empty entry warns but leaves the dialog open for more input.
-            If Datalength = "" Then
+            If Inputdata = "" Then
 
                 MsgBox(My.Resources.msg025)
                 Beep()
@@ -45,7 +45,7 @@ Public Class SettingDisp1
             End If
 
             ' Both limits are inclusive. Val reads a lone "-" as 0, so "-" alone is checked as 0.
-            If (Val(Datalength) > High_lim) Then
+            If (Val(Inputdata) > High_lim) Then
 
                 MsgBox(My.Resources.msg025)
                 ChangeData.Text = ""
@@ -53,7 +53,7 @@ Public Class SettingDisp1
                 DispSetdata.Focus()
                 Exit Sub
 
-            ElseIf (Val(Datalength) < Low_lim) Then
+            ElseIf (Val(Inputdata) < Low_lim) Then
 
 
                 MsgBox(My.Resources.msg025)
@@ -69,15 +69,15 @@ Public Class SettingDisp1
             ' the high limit.
             Select Case setflgSH
                 Case 0
-                    MainDisp.Lbl_High1.Text = Datalength
+                    MainDisp.Lbl_High1.Text = Inputdata
                 Case 1
-                    MainDisp.Lbl_Low1.Text = Datalength
+                    MainDisp.Lbl_Low1.Text = Inputdata
                 Case 2
-                    MainDisp.Lbl_T2.Text = Datalength
+                    MainDisp.Lbl_T2.Text = Inputdata
                 Case 3
-                    MainDisp.Lbl_Division1.Text = Datalength
+                    MainDisp.Lbl_Division1.Text = Inputdata
                 Case Else
-                    MainDisp.Lbl_High1.Text = Datalength
+                    MainDisp.Lbl_High1.Text = Inputdata
             End Select
 
         End If
@@ -116,7 +116,7 @@ Public Class SettingDisp1
 
     Private Sub DispSetdata_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DispSetdata.KeyPress
 
-        Dim Datalength, key, data1 As String
+        Dim Inputdata, key, data1 As String
         key = e.KeyChar
         Select Case e.KeyChar
             Case "0"c, "1"c, "2"c, "3"c, "4"c, "5"c, "6"c, "7"c, "8"c, "9"c
@@ -136,9 +136,9 @@ Public Class SettingDisp1
                     Exit Sub
                 End If
 
-                Datalength = DispSetdata.Text
+                Inputdata = DispSetdata.Text
 
-                If Datalength = "" Then
+                If Inputdata = "" Then
 
                     MsgBox(My.Resources.msg025)
                     Beep()
@@ -147,14 +147,14 @@ Public Class SettingDisp1
                     Exit Sub
                 End If
 
-                If (Val(Datalength) > High_lim) Then
+                If (Val(Inputdata) > High_lim) Then
                     MsgBox(My.Resources.msg025)
                     ChangeData.Text = ""
                     DispSetdata.Text = ""
                     DispSetdata.Focus()
 
                     Exit Sub
-                ElseIf (Val(Datalength) < Low_lim) Then
+                ElseIf (Val(Inputdata) < Low_lim) Then
 
 
                     MsgBox(My.Resources.msg025)
@@ -168,15 +168,15 @@ Public Class SettingDisp1
 
                 Select Case setflgSH
                     Case 0
-                        MainDisp.Lbl_High1.Text = Datalength
+                        MainDisp.Lbl_High1.Text = Inputdata
                     Case 1
-                        MainDisp.Lbl_Low1.Text = Datalength
+                        MainDisp.Lbl_Low1.Text = Inputdata
                     Case 2
-                        MainDisp.Lbl_T2.Text = Datalength
+                        MainDisp.Lbl_T2.Text = Inputdata
                     Case 3
-                        MainDisp.Lbl_Division1.Text = Datalength
+                        MainDisp.Lbl_Division1.Text = Inputdata
                     Case Else
-                        MainDisp.Lbl_High1.Text = Datalength
+                        MainDisp.Lbl_High1.Text = Inputdata
                 End Select
                 Close()
 
@@ -192,7 +192,7 @@ Public Class SettingDisp1
     ''' <summary>
     ''' A minus sign is allowed only as the first character, and only when Mainasu is False.
     ''' </summary>
-    Private Sub Button11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         If Mainasu = False Then
             If ChangeData.Text = "" Then
                 ChangeData.Text = "-"
