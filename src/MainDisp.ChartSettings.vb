@@ -168,8 +168,8 @@ Partial Public Class MainDisp
                 End If
                 ' This is the sum of the 0/1 trace switches. Zero means there is nothing to draw,
                 ' so charting does not start and msg116 is shown.
-                If Not Count = 0 Then
-                    If Not ChartStartflg = True Then
+                If Count <> 0 Then
+                    If ChartStartflg = False Then
                         ChartStartflg = True
                         LogStartflg = False
                     End If
@@ -194,7 +194,7 @@ Partial Public Class MainDisp
                     restartflg3 = True
                     restartflg4 = True
 
-                    If Not Timer_Chart.Enabled = True Then
+                    If Timer_Chart.Enabled = False Then
                         Timer_Chart.Enabled = True
                     End If
                 Else

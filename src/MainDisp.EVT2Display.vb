@@ -3,7 +3,7 @@ Option Explicit On
 Partial Public Class MainDisp
     Inherits System.Windows.Forms.Form
 
-#Region "イベントサブルーチン　EVT2 O舌26ί"
+#Region "イベントサブルーチン　EVT2"
     ''' <summary>
     ''' Sets the visibility of the EVT2 zone and point setting buttons and labels, and records each
     ''' one in ACx_INT.VisibleSet. Every path writes every control and VisibleSet entry in the

@@ -195,7 +195,7 @@ Partial Public Class MainDisp
 			' The check is true when LMod is 0 or lies in 13 to 19 inclusive, and then only the
 			' event type entry 046 stays visible. Examples: 0, 13, 16 and 19 hide the rest; 12, 20
 			' and -1 fall through and show it.
-			If Not (LMod <> 0 AndAlso (LMod < 13 OrElse LMod > 19)) Then
+			If LMod = 0 Or (LMod >= 13 And LMod <= 19) Then
 				Cmd_Set055.Visible = False
 				Cmd_Set056.Visible = False
 				Cmd_Set057.Visible = False

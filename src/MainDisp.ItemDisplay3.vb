@@ -30,7 +30,7 @@ Partial Public Class MainDisp
 			
 			' Item 13 needs setdata(319), 321 and 322 all nonzero. VB And on these Boolean results
 			' evaluates every operand, so all three reads always happen.
-			If (((ACx_INT.setdata(319) <> &H0)) And ((ACx_INT.setdata(321) <> &H0)) And ((ACx_INT.setdata(322) <> &H0))) Then
+			If (((ACx_INT.setdata(319) <> 0)) And ((ACx_INT.setdata(321) <> 0)) And ((ACx_INT.setdata(322) <> 0))) Then
 				
 				
 				Cmd_Set013.Visible = True
@@ -59,10 +59,9 @@ Partial Public Class MainDisp
 			
 		End If
 		
-		' 16384 is the same bit as &H4000. Item 27 is shown only when this MonOPUSE bit is clear,
-		' MonSETTYPE bit &H10 is clear and setdata(319) is nonzero. The first of these tests that
-		' fails hides it.
-		If ((ACx_INT.MonOPUSE And 16384) = &H4000) Then
+		' Item 27 is shown only when this MonOPUSE bit is clear, MonSETTYPE bit &H10 is clear and
+		' setdata(319) is nonzero. The first of these tests that fails hides it.
+		If ((ACx_INT.MonOPUSE And &H4000) = &H4000) Then
 			
 			Cmd_Set027.Visible = False
 			Lbl_027.Visible = False
@@ -85,7 +84,7 @@ Partial Public Class MainDisp
 			Else
 				
 				' Item 27 also follows the setdata(319) rule used for items 12 and 16 to 20 below.
-				If ((ACx_INT.setdata(319) = &H0)) Then
+				If ((ACx_INT.setdata(319) = 0)) Then
 					
 					Cmd_Set027.Visible = False
 					Lbl_027.Visible = False
@@ -111,7 +110,7 @@ Partial Public Class MainDisp
 		
 		' A zero setdata(319) hides the whole group of 12 and 16 to 20 and puts item 31 on screen
 		' instead.
-		If ((ACx_INT.setdata(319) = &H0)) Then
+		If ((ACx_INT.setdata(319) = 0)) Then
 			
 			Cmd_Set012.Visible = False
 			Cmd_Set016.Visible = False
@@ -152,7 +151,7 @@ Partial Public Class MainDisp
 			
 			' The four tests on setdata(321) and setdata(322) cover every zero and nonzero
 			' pairing, so exactly one of them runs.
-			If ((ACx_INT.setdata(321) <> &H0) And (ACx_INT.setdata(322) <> &H0)) Then
+			If ((ACx_INT.setdata(321) <> 0) And (ACx_INT.setdata(322) <> 0)) Then
 				
 				' When MonSTATUS2 bit &H1000 is set, item 12 follows bit &H2000. When it is clear,
 				' item 12 is shown regardless of &H2000.
@@ -228,7 +227,7 @@ Partial Public Class MainDisp
 				
 				' With setdata(321) zero, this branch and the next produce the same layout,
 				' whatever setdata(322) holds.
-				If ((ACx_INT.setdata(321) = &H0) And (ACx_INT.setdata(322) <> &H0)) Then
+				If ((ACx_INT.setdata(321) = 0) And (ACx_INT.setdata(322) <> 0)) Then
 					
 					If ((ACx_INT.MonSTATUS2 And &H2000) = &H2000) Then
 						
@@ -297,7 +296,7 @@ Partial Public Class MainDisp
 
                 Else
 					
-					If ((ACx_INT.setdata(321) = &H0) And (ACx_INT.setdata(322) = &H0)) Then
+					If ((ACx_INT.setdata(321) = 0) And (ACx_INT.setdata(322) = 0)) Then
 						
 						If ((ACx_INT.MonSTATUS2 And &H2000) = &H2000) Then
 							
@@ -365,7 +364,7 @@ Partial Public Class MainDisp
 						
 						' Item 12 is hidden here and its caption is not reassigned, so
 						' Cmd_Set012.Text and LoadResString1(12) keep whatever they held before.
-						If ((ACx_INT.setdata(321) <> &H0) And (ACx_INT.setdata(322) = &H0)) Then
+						If ((ACx_INT.setdata(321) <> 0) And (ACx_INT.setdata(322) = 0)) Then
 							
 							Cmd_Set012.Visible = False
 							Cmd_Set016.Visible = True
@@ -417,7 +416,7 @@ Partial Public Class MainDisp
 		If ((ACx_INT.MonOPUSE And &H100) = &H100) Then
 			
 			' A zero setdata(319) leaves only items 35 and 36 of this group.
-			If ((ACx_INT.setdata(319) = &H0)) Then
+			If ((ACx_INT.setdata(319) = 0)) Then
 				
 				Cmd_Set015.Visible = False
 				Cmd_Set028.Visible = False
@@ -458,7 +457,7 @@ Partial Public Class MainDisp
 			Else
 				
 				' A nonzero setdata(319) with a zero setdata(320) adds item 15 to items 35 and 36.
-				If ((ACx_INT.setdata(320) = &H0)) Then
+				If ((ACx_INT.setdata(320) = 0)) Then
 					
 					Cmd_Set015.Visible = True
 					Cmd_Set028.Visible = False

@@ -590,7 +590,4 @@ Partial Public Class MainDisp
     End Sub
 #End Region
 
-#Region "Declarations"
-#End Region
-
 End Class

@@ -39,7 +39,7 @@ Partial Public Class MainDisp
         End If
 
 
-        If (MonOPUSE And &H1) = &H1 = True Then
+        If (MonOPUSE And &H1) = &H1 Then
             ' With the input option (MonOPUSE bit &H1), the memo row shows when any of settings 40
             ' to 43 equals 1. Without it, the row follows step-status bit &H1000.
             If setdata(40) = 1 Or setdata(41) = 1 Or setdata(42) = 1 Or setdata(43) = 1 Then
@@ -191,7 +191,7 @@ Partial Public Class MainDisp
                 ' With step status but no running program, the values are blanked and ProgressBar1
                 ' is set to 0, below the floor of 5 used while running. ProgressBar3 and
                 ' ProgressBar4 keep their last values.
-                Lbl_SV.Text = "" : Lbl_MEMO.Text = "" : Lbl_TIME.Text = "" : Lbl_MV1.Text = "" : Lbl_TIME.Text = "" : Label3.Visible = True
+                Lbl_SV.Text = "" : Lbl_MEMO.Text = "" : Lbl_TIME.Text = "" : Lbl_MV1.Text = "" : Label3.Visible = True
                 If setdata(77) = 0 Then Label3.Text = My.Resources.msg279 Else Label3.Text = My.Resources.msg280
                 ProgressBar1.Value = 0
             End If
@@ -363,7 +363,7 @@ Partial Public Class MainDisp
                 '##########################
                 If (MonSTATUS2 And &H4000) = &H4000 Then Lbl_WAIT.BackColor = Color.Orange Else Lbl_WAIT.BackColor = Color.White
             Else
-                Lbl_SV.Text = "" : Lbl_MEMO.Text = "" : Lbl_TIME.Text = "" : Lbl_MV1.Text = "" : Lbl_TIME.Text = "" : Label3.Visible = True
+                Lbl_SV.Text = "" : Lbl_MEMO.Text = "" : Lbl_TIME.Text = "" : Lbl_MV1.Text = "" : Label3.Visible = True
                 If setdata(77) = 0 Then Label3.Text = My.Resources.msg279 Else Label3.Text = My.Resources.msg280
                 ProgressBar1.Value = 0
             End If

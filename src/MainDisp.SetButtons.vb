@@ -2,9 +2,6 @@ Option Strict Off
 Option Explicit On
 Partial Public Class MainDisp
     Inherits System.Windows.Forms.Form
-#Region " Windows フォーム デザイナで生成されたコード "
-
-#End Region
 
     '======================================================================
     '　処理名　：定期読込(PID)

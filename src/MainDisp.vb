@@ -10,8 +10,5 @@ Imports BRAMELIA.modDeclare
 
 Partial Public Class MainDisp
     Inherits System.Windows.Forms.Form
-	
-#Region "Control Variable"
-#End Region
-	
+
 End Class

@@ -6,7 +6,7 @@ Imports Microsoft.VisualBasic.PowerPacks.Printing
 ''' <summary>The trend chart of the main window: start and stop, its settings in ACDR.txt, the CSV log, the print.</summary>
 Public Class ChartTests
 
-    ''' <summary>Goes online against the stand-in as the program does: standby, the ONLINE button, the read.</summary>
+    ''' <summary>Closes the window and the port and puts back the flags, chart settings, controller and ACDR.txt that a test changed.</summary>
     Private Shared Sub Reset(ByVal form As MainDisp)
         form.Dispose()
         If ACx_INT.ACxCom IsNot Nothing Then ACx_INT.ACxCom.PortClose()
