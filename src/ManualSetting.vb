@@ -9,25 +9,25 @@ Public Class ManualSetting
         'OKボタン
         Dim Int_Data As String
         Dim Dec_Data As String = DispSetdata.Text
-        Dim Int, Dec As Short
+        Dim TextLen, StartPos As Short
         Dim Index As Short
         Index = -1
         If (sender Is OK) Then
             If ACx_INT.Setdecmflg = True Then
-                ' Int is the full text length and the loop leaves Dec as one past the last "." (0
-                ' if none), so Int - Dec counts the characters after the last point. For example,
-                ' "12.34" gives 5 - 3 = 2.
-                Int = Dec_Data.Length
+                ' TextLen is the full text length and the loop leaves StartPos as one past the last
+                ' "." (0 if none), so TextLen - StartPos counts the characters after the last point.
+                ' For example, "12.34" gives 5 - 3 = 2.
+                TextLen = Dec_Data.Length
                 Do While True
                     Index = Dec_Data.IndexOf(".", Index + 1)
                     If Index = -1 Then
                         Exit Do
                     End If
-                    Dec = Index + 1
+                    StartPos = Index + 1
                 Loop
                 ' The digits after the point must match DecimalPoint exactly. With no point the
                 ' whole length is compared, so "12" passes only when DecimalPoint is 2.
-                If (Int - Dec <> ACx_INT.DecimalPoint) Then
+                If (TextLen - StartPos <> ACx_INT.DecimalPoint) Then
                     MsgBox(My.Resources.msg025)
                     ChangeData.Text = ""
                     DispSetdata.Text = ""
@@ -176,7 +176,7 @@ Public Class ManualSetting
         Dim Int_Data As String
         ' The text is read before this key is applied, so Enter validates exactly what is shown.
         Dim Dec_Data As String = DispSetdata.Text
-        Dim Int, Dec As Short
+        Dim TextLen, StartPos As Short
         Dim Index As Short
         Index = -1
         Dim ws As String
@@ -201,15 +201,15 @@ Public Class ManualSetting
             ' Enter and "l" both commit, using the same checks as the OK button.
             Case ChrW(13), "l"c
                 If ACx_INT.Setdecmflg = True Then
-                    Int = Dec_Data.Length
+                    TextLen = Dec_Data.Length
                     Do While True
                         Index = Dec_Data.IndexOf(".", Index + 1)
                         If Index = -1 Then
                             Exit Do
                         End If
-                        Dec = Index + 1
+                        StartPos = Index + 1
                     Loop
-                    If (Int - Dec <> ACx_INT.DecimalPoint) Then
+                    If (TextLen - StartPos <> ACx_INT.DecimalPoint) Then
                         MsgBox(My.Resources.msg025)
                         ChangeData.Text = ""
                         DispSetdata.Text = ""

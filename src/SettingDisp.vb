@@ -15,7 +15,7 @@ Public Class SettingDisp
     ''' and closes.
     ''' </summary>
     Private Sub MyBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click, Cancel.Click
-        Dim decmpos As Short
+        Dim TextLen As Short
         Dim StartPos As Short
         Dim CountDp As Short
         Dim StrVal As String
@@ -27,7 +27,7 @@ Public Class SettingDisp
         If sender Is OK Then
             If Setdecmflg = True Then
                 If DecimalPoint <> 0 Then
-                    decmpos = CShort(temp.Length)
+                    TextLen = CShort(temp.Length)
 
                     ' Walks every "." and leaves StartPos just past the last one. The loop ends
                     ' when IndexOf returns -1.
@@ -56,7 +56,7 @@ Public Class SettingDisp
                     ' This is the number of digits after the last point: text length minus the
                     ' index just past it. For "12.34", the length is 5 and the point is at index
                     ' 2, so StartPos is 3 and CountDp is 2.
-                    CountDp = decmpos - StartPos
+                    CountDp = TextLen - StartPos
                     If CountDp <> DecimalPoint Then
 
                         MsgBox(My.Resources.msg025)
@@ -463,7 +463,7 @@ Public Class SettingDisp
 
     Private Sub DispSetdata_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DispSetdata.KeyPress
 
-        Dim decmpos As Short
+        Dim TextLen As Short
         Dim StartPos As Short
         Dim CountDp As Short
         Dim StrVal As String
@@ -499,7 +499,7 @@ Public Class SettingDisp
             Case Chr(13)
                 If Setdecmflg = True Then
                     If DecimalPoint <> 0 Then
-                        decmpos = CShort(temp.Length)
+                        TextLen = CShort(temp.Length)
 
                         Do While True  '小数点カウント
                             ENDNO = temp.IndexOf(".", ENDNO + 1)
@@ -521,7 +521,7 @@ Public Class SettingDisp
                                 StartPos = CShort(ENDNO + 1)
                             End If
                         Loop
-                        CountDp = decmpos - StartPos
+                        CountDp = TextLen - StartPos
                         If CountDp <> DecimalPoint Then
 
                             MsgBox(My.Resources.msg025)
