@@ -179,14 +179,14 @@ Public Class ManualSetting
         Dim TextLen, StartPos As Short
         Dim Index As Short
         Index = -1
-        Dim ws As String
+        Dim key As String
 
 
-        ws = e.KeyChar
+        key = e.KeyChar
         Select Case e.KeyChar
             Case "0"c To "9"c
-                ws = ChangeData.Text & ws
-                ChangeData.Text = ws
+                key = ChangeData.Text & key
+                ChangeData.Text = key
             ' The buffer is not updated here; KeyPress is not marked handled, so the text box
             ' inserts the character itself.
             Case "-"c

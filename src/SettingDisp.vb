@@ -468,7 +468,7 @@ Public Class SettingDisp
         Dim CountDp As Short
         Dim StrVal As String
         Dim temp As String
-        Dim STR1, STR2 As String
+        Dim key, data1 As String
         Dim ENDNO As Short
 
         ' Read before the pressed key reaches the text box, so on Enter the check sees the text
@@ -476,14 +476,14 @@ Public Class SettingDisp
         temp = DispSetdata.Text
         ENDNO = -1
 
-        STR1 = e.KeyChar
+        key = e.KeyChar
         Select Case e.KeyChar
             ' Digits are copied into ChangeData. e.Handled stays False, so the text box also
             ' inserts the key itself.
             Case ChrW(Keys.D0) To ChrW(Keys.D9)
 
-                STR2 = ChangeData.Text & STR1
-                ChangeData.Text = STR2
+                data1 = ChangeData.Text & key
+                ChangeData.Text = data1
             Case "-"c
 
             ' Only sets DP. The point reaches the text box through its own default handling, not
