@@ -7,7 +7,7 @@ Partial Public Class MainDisp
         Dim MV1pen As System.Drawing.Pen
         Dim MV2pen As System.Drawing.Pen
         Dim ChartGRAF As System.Drawing.Graphics
-        Dim val3 As Integer
+        Dim i As Integer
         Dim FileNo As Integer
 
         ' Pens take the colours of the four colour buttons on every call, so a colour change shows
@@ -28,19 +28,19 @@ Partial Public Class MainDisp
                 ChartGRAF.Clear(Color.White)
 
                 '---------------- ChartY軸の点線表示（START）-----------------------------
-                For val3 = 250 / Val(Chart_Y) To Int((250 / Val(Chart_Y)) * (Val(Chart_Y) - 1)) Step Int(250 / Val(Chart_Y))
+                For i = 250 / Val(Chart_Y) To Int((250 / Val(Chart_Y)) * (Val(Chart_Y) - 1)) Step Int(250 / Val(Chart_Y))
                     ' Horizontal grid lines are drawn every 250 / Chart_Y pixels up from the
                     ' bottom, leaving out the edges. For example, Chart_Y 5 gives lines at 50,
                     ' 100, 150 and 200.
-                    ChartGRAF.DrawLine(System.Drawing.Pens.Silver, 0, PictureBox1.Size.Height - val3, 700, PictureBox1.Size.Height - val3)
+                    ChartGRAF.DrawLine(System.Drawing.Pens.Silver, 0, PictureBox1.Size.Height - i, 700, PictureBox1.Size.Height - i)
                 Next
                 '---------------- ChartY軸の点線表示（END）------------------------------
 
-                For val3 = 1 To 9
+                For i = 1 To 9
 
                     ' Nine vertical grid lines, 70 pixels apart, split the 700-pixel width into
                     ' ten.
-                    ChartGRAF.DrawLine(System.Drawing.Pens.Silver, val3 * 70, 0, val3 * 70, 250)
+                    ChartGRAF.DrawLine(System.Drawing.Pens.Silver, i * 70, 0, i * 70, 250)
                 Next
 
                 ' The first tick of a run draws the grid and logs at once; the due-time check runs

@@ -186,9 +186,9 @@ Partial Public Class MainDisp
         ' 159 is 175 - 16 and 301 is 317 - 16, so this loop hides the same span as the Cmd_PSet
         ' lines above, 143 entries each. Every index in the span is cleared, not only the row
         ' steps. A Short holds values up to 32767, so the bounds are well within range.
-        For Loop_n As Short = 159 To 301
-            ACx_INT.VisibleSet(Loop_n) = False
-        Next Loop_n
+        For i As Short = 159 To 301
+            ACx_INT.VisibleSet(i) = False
+        Next i
 
 
         '------------------------------------------------------------------------------------------------------------------------------------------
@@ -648,9 +648,9 @@ Partial Public Class MainDisp
 
         ' 211 is 227 - 16 and 301 is 317 - 16, so this loop matches the Cmd_PSet span above, 91
         ' entries. The upper bound is the same 301 used in Del2Display.
-        For Loop_n As Short = 211 To 301
-            ACx_INT.VisibleSet(Loop_n) = False
-        Next Loop_n
+        For i As Short = 211 To 301
+            ACx_INT.VisibleSet(i) = False
+        Next i
 
 
         '------------------------------------------------------------------------------------------------------------------------------------------
