@@ -59,7 +59,7 @@ Partial Public Class MainDisp
 			
 		End If
 		
-		' Item 27 is shown only when this MonOPUSE bit is clear, MonSETTYPE bit &H10 is clear and
+		' Item 27 is shown only when MonOPUSE bit &H4000 is clear, MonSETTYPE bit &H10 is clear and
 		' setdata(319) is nonzero. The first of these tests that fails hides it.
 		If ((ACx_INT.MonOPUSE And &H4000) = &H4000) Then
 			

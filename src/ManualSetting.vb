@@ -179,14 +179,14 @@ Public Class ManualSetting
         Dim TextLen, StartPos As Short
         Dim Index As Short
         Index = -1
-        Dim key As String
+        Dim key, data1 As String
 
 
         key = e.KeyChar
         Select Case e.KeyChar
             Case "0"c To "9"c
-                key = ChangeData.Text & key
-                ChangeData.Text = key
+                data1 = ChangeData.Text & key
+                ChangeData.Text = data1
             ' The buffer is not updated here; KeyPress is not marked handled, so the text box
             ' inserts the character itself.
             Case "-"c

@@ -135,8 +135,8 @@ Public Class SettingDisp
             ' prevent that only when High_lim and Low_lim lie within that range.
             setdata(SetNo) = CShort(Val(StrVal))
 
-            ' Online, only the stored value changes, and CommSubState.Sending marks it to be sent. The
-            ' dependent limit updates below run only offline.
+            ' Online, only the stored value changes, and CommSubState.Sending marks it to be sent.
+            ' The dependent limit updates below run only offline.
             If onlineflg = True Then
                 CommState = CommSubState.Sending
             Else
