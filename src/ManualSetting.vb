@@ -113,6 +113,8 @@ Public Class ManualSetting
 
             Close()
         Else
+            ACx_INT.DP = False
+            ACx_INT.Mainasu = False
             Close()
         End If
     End Sub

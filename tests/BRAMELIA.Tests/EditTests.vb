@@ -159,6 +159,27 @@ Public Class EditTests
         Assert.True(secondPointHandled)
         Assert.Equal(505, ACx_INT.setdata(101))
         Assert.Equal("50.5", form.Lbl_101.Text)
+
+        ' A point typed, then Cancel: the next entry, typed on the keyboard, keeps its point.
+        Using a As New Answer(DialogResult.OK, Sub(f)
+                                                   Dim d As ManualSetting = f
+                                                   KeyHandled(d.DispSetdata, "."c)
+                                                   d.Cancel.PerformClick()
+                                               End Sub)
+            Click(form.Cmd_Set101)
+        End Using
+        Using a As New Answer(DialogResult.OK, Sub(f)
+                                                   Dim d As ManualSetting = f
+                                                   For Each key As Char In "50.0"
+                                                       If Not KeyHandled(d.DispSetdata, key) Then d.DispSetdata.AppendText(key)
+                                                   Next key
+                                                   d.OK.PerformClick()
+                                                   d.Close() ' a refused entry leaves it open
+                                               End Sub)
+            Click(form.Cmd_Set101)
+            Assert.Empty(a.Texts)
+        End Using
+        Assert.Equal(500, ACx_INT.setdata(101))
     End Sub
 
     <Fact>
