@@ -220,6 +220,9 @@ Partial Public Class MainDisp
         ' The digits are taken from position 8 of the button name, so "Cmd_Set014" gives 14.
         ' Buttons must keep the "Cmd_Set" prefix and a three-digit number for this to work.
         SetNo = CShort(Val(Mid(Name, 8, 3)))
+        ' A new entry starts with no point and no sign, however the last dialog was closed.
+        DP = False
+        Mainasu = False
 
         Select Case SetNo
             ' Cases are tested in order and the first match wins. A number listed here must not
@@ -365,6 +368,8 @@ Partial Public Class MainDisp
         ' case runs them a second time.
         init_setdata(MakeTextdata(SetNo))
         setdata2(SetNo) = setdata(SetNo)
+        DP = False
+        Mainasu = False
         Select Case SetNo
             '時間設定
             Case 124, 137, 150, 163, 176, 189, 202, 215, 228, 241, 254, 267, 280, 293, 306, 74, 75

@@ -160,26 +160,30 @@ Public Class EditTests
         Assert.Equal(505, ACx_INT.setdata(101))
         Assert.Equal("50.5", form.Lbl_101.Text)
 
-        ' A point typed, then Cancel: the next entry, typed on the keyboard, keeps its point.
-        Using a As New Answer(DialogResult.OK, Sub(f)
-                                                   Dim d As ManualSetting = f
-                                                   KeyHandled(d.DispSetdata, "."c)
-                                                   d.Cancel.PerformClick()
-                                               End Sub)
-            Click(form.Cmd_Set101)
-        End Using
-        Using a As New Answer(DialogResult.OK, Sub(f)
-                                                   Dim d As ManualSetting = f
-                                                   For Each key As Char In "50.0"
-                                                       If Not KeyHandled(d.DispSetdata, key) Then d.DispSetdata.AppendText(key)
-                                                   Next key
-                                                   d.OK.PerformClick()
-                                                   d.Close() ' a refused entry leaves it open
-                                               End Sub)
-            Click(form.Cmd_Set101)
-            Assert.Empty(a.Texts)
-        End Using
-        Assert.Equal(500, ACx_INT.setdata(101))
+        ' A point typed, then Cancel or the close box (Close()): the next entry, typed on the
+        ' keyboard, keeps its point.
+        For Each byCloseBox As Boolean In {False, True}
+            ACx_INT.setdata(101) = 0
+            Using a As New Answer(DialogResult.OK, Sub(f)
+                                                       Dim d As ManualSetting = f
+                                                       KeyHandled(d.DispSetdata, "."c)
+                                                       If byCloseBox Then d.Close() Else d.Cancel.PerformClick()
+                                                   End Sub)
+                Click(form.Cmd_Set101)
+            End Using
+            Using a As New Answer(DialogResult.OK, Sub(f)
+                                                       Dim d As ManualSetting = f
+                                                       For Each key As Char In "50.0"
+                                                           If Not KeyHandled(d.DispSetdata, key) Then d.DispSetdata.AppendText(key)
+                                                       Next key
+                                                       d.OK.PerformClick()
+                                                       d.Close() ' a refused entry leaves it open
+                                                   End Sub)
+                Click(form.Cmd_Set101)
+                Assert.Empty(a.Texts)
+            End Using
+            Assert.True(ACx_INT.setdata(101) = 500, "closed by its close box: " & byCloseBox)
+        Next byCloseBox
     End Sub
 
     <Fact>
